@@ -1,0 +1,15 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Function SynchL1Error(ByVal EM As String) As Boolean
+        ' Modal box, so SyncError updates only after it closes.
+        MsgBox(EM, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "SyreRo")
+        ' Always True.
+        Dim result As Boolean = True
+        SyncError = EM
+        Return result
+
+    End Function
+
+
+End Class

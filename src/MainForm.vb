@@ -1,0 +1,159 @@
+Option Explicit On
+
+Imports System.Resources.ResourceManager
+Imports System.Drawing.Imaging
+Imports Plotter
+Imports Plotter.Entity
+Imports Microsoft.Office.Interop
+Imports System.Math
+Imports System.ComponentModel
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' These fields only declare the controls. Creating them, choosing each one's parent container,
+    ''' and setting layout and tab order all happen in InitializeComponent, so reordering these
+    ''' lines changes nothing on screen. ToolTip1 is Public while the controls are Friend, so code
+    ''' outside this assembly can reach the tooltip but not the controls.
+    ''' </summary>
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents lb4D1 As System.Windows.Forms.Label
+    Friend WithEvents Label302 As System.Windows.Forms.Label
+    Friend WithEvents Label303 As System.Windows.Forms.Label
+    Friend WithEvents tb6D0 As System.Windows.Forms.TextBox
+    Friend WithEvents cb1D1 As System.Windows.Forms.ComboBox
+    Friend WithEvents tb4D11 As System.Windows.Forms.TextBox
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbJacking As System.Windows.Forms.GroupBox
+    Friend WithEvents tb1D3b As System.Windows.Forms.TextBox
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents tb1D3a As System.Windows.Forms.TextBox
+    Friend WithEvents tbOtherLocation As System.Windows.Forms.TextBox
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents obLocation2 As System.Windows.Forms.RadioButton
+    Friend WithEvents obLocation1 As System.Windows.Forms.RadioButton
+    Friend WithEvents tb2Leq As System.Windows.Forms.TextBox
+    Friend WithEvents Label307 As System.Windows.Forms.Label
+    Friend WithEvents Loads5Tab As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents tb5L43 As System.Windows.Forms.TextBox
+    Friend WithEvents tb5L42 As System.Windows.Forms.TextBox
+    Friend WithEvents tb5L41 As System.Windows.Forms.TextBox
+    Friend WithEvents tb5L33 As System.Windows.Forms.TextBox
+    Friend WithEvents tb5L32 As System.Windows.Forms.TextBox
+    Friend WithEvents tb5L31 As System.Windows.Forms.TextBox
+    Friend WithEvents Label304 As System.Windows.Forms.Label
+    Friend WithEvents Label305 As System.Windows.Forms.Label
+    Friend WithEvents Label306 As System.Windows.Forms.Label
+    Friend WithEvents tb4L153 As System.Windows.Forms.TextBox
+    Friend WithEvents tb4L152 As System.Windows.Forms.TextBox
+    Friend WithEvents tb4L151 As System.Windows.Forms.TextBox
+    Friend WithEvents tb4L143 As System.Windows.Forms.TextBox
+    Friend WithEvents tb4L142 As System.Windows.Forms.TextBox
+    Friend WithEvents tb4L141 As System.Windows.Forms.TextBox
+    Friend WithEvents Label277 As System.Windows.Forms.Label
+    Friend WithEvents Label278 As System.Windows.Forms.Label
+    Friend WithEvents Label279 As System.Windows.Forms.Label
+    Friend WithEvents Label308 As System.Windows.Forms.Label
+    Friend WithEvents tb1D2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label309 As System.Windows.Forms.Label
+    Friend WithEvents tb2DL13 As System.Windows.Forms.TextBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents tb2DL3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label310 As System.Windows.Forms.Label
+
+    ''' <summary>
+    ''' String fields start as Nothing, not as an empty string. The = operator treats Nothing and ""
+    ''' as equal, but calling a member such as Length or Trim on Nothing throws
+    ''' NullReferenceException.
+    ''' </summary>
+    Public FileStatus As String
+    ''' <summary>
+    ''' Because this is declared As Object, member access and operators on it are resolved at run
+    ''' time. A value of an unexpected type fails only when that line executes.
+    ''' </summary>
+    Public PretensionStatus As Object
+    Public PretensionPath As String
+    ''' <summary>
+    ''' Short holds -32,768 to 32,767, and assigning 40000 throws OverflowException. The same range
+    ''' applies to SBSini and DivSuper.
+    ''' </summary>
+    Public Starting As Short
+    ''' <summary>
+    ''' Point is a value type, so reading this field gives a copy. It is (0, 0) until assigned.
+    ''' </summary>
+    Public MainLocation As System.Drawing.Point
+    ''' <summary>
+    ''' Workbook references are COM objects held through runtime callable wrappers. They are usable
+    ''' only while the workbook is open in Excel; calls through them after it closes throw
+    ''' COMException.
+    ''' </summary>
+    Public xlBook As Microsoft.Office.Interop.Excel.Workbook
+    Public xlFrame As Microsoft.Office.Interop.Excel.Workbook
+    Public xlImport As Microsoft.Office.Interop.Excel.Workbook
+
+
+    ''' <summary>
+    ''' Each worksheet field holds its own reference, separate from the workbook fields above.
+    ''' Closing or replacing a workbook does not clear them, so a sheet field can still point into a
+    ''' workbook that is gone. Cell indices on a worksheet are 1-based: Cells(1, 1) is A1.
+    ''' </summary>
+    Public wd As Microsoft.Office.Interop.Excel.Worksheet
+    Public wf As Microsoft.Office.Interop.Excel.Worksheet
+    Public wf2 As Microsoft.Office.Interop.Excel.Worksheet
+    Public ws As Microsoft.Office.Interop.Excel.Worksheet
+    Public ws1 As Microsoft.Office.Interop.Excel.Worksheet
+    Public ws2 As Microsoft.Office.Interop.Excel.Worksheet
+    Public ww As Microsoft.Office.Interop.Excel.Worksheet
+    Public wi As Microsoft.Office.Interop.Excel.Worksheet
+    Public wp As Microsoft.Office.Interop.Excel.Worksheet
+    Public wg As Microsoft.Office.Interop.Excel.Worksheet
+    Public wss As Microsoft.Office.Interop.Excel.Worksheet
+    Public wimp As Microsoft.Office.Interop.Excel.Worksheet
+    Public wk2 As Microsoft.Office.Interop.Excel.Worksheet
+    Public wsh As Microsoft.Office.Interop.Excel.Worksheet
+
+    Public MyImport As String
+    Public MyFile As String
+    Public MyPreFile As String
+    Public PrintComb As String
+    Public EnterTime As Double
+    Public WallType As String
+    Public SyncError As String
+    Public DivSuper As Short
+
+    Public Side As String
+    Public ClassCD As String
+    Public Density As String
+    ''' <summary>
+    ''' Integer is a 32-bit signed value.
+    ''' </summary>
+    Public MyRow As Integer
+    ''' <summary>
+    ''' Single keeps about seven significant digits. A Double such as 1.23456789 stored here comes
+    ''' back as roughly 1.2345679.
+    ''' </summary>
+    Public IFactor As Single
+    ''' <summary>
+    ''' These flags are False until assigned.
+    ''' </summary>
+    Public CheckValid As Boolean
+    Public ValidIgnore As Boolean
+    Public BackTo1 As Boolean
+
+    ''' <summary>
+    ''' Declared without WithEvents, so Handles clauses cannot bind to it and handlers need
+    ''' AddHandler. DoWork runs on a thread-pool thread and must not touch the controls above.
+    ''' ProgressChanged and RunWorkerCompleted are raised on the UI thread when RunWorkerAsync is
+    ''' called from it. RunWorkerAsync while IsBusy is True throws InvalidOperationException, and
+    ''' ReportProgress throws unless WorkerReportsProgress is True.
+    ''' </summary>
+    Private _backgroundworker1 As System.ComponentModel.BackgroundWorker
+
+End Class

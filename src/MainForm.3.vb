@@ -73,16 +73,16 @@ FileExit:
 		Else
 			Exit Sub
 		End If
-		' SlashLast ends one past the last backslash. For "C:\M\a.xlsm" (length 11) it ends at 6,
+		' SlashLast ends one past the last directory separator. For "C:\M\a.xlsm" (length 11) it ends at 6,
 		' so the path is Left(4) = "C:\M" and the name is Right(6) = "a.xlsm".
 		SlashLast = 1
 		Length = Len(MyFile)
 		Do
-			SlashNext = InStr(SlashLast, MyFile, "\")
+			SlashNext = InStr(SlashLast, MyFile, IO.Path.DirectorySeparatorChar)
 			If SlashNext = 0 Then Exit Do
 			SlashLast = SlashNext + 1
 		Loop
-		' This is only true when the name holds at least one backslash; otherwise nothing is
+		' This is only true when the name holds at least one separator; otherwise nothing is
 		' opened.
 		If SlashLast > 1 Then
 			lbPath.Text = Strings.Left(MyFile, SlashLast - 2)

@@ -88,16 +88,16 @@ Partial Friend Class MainForm
 
         ' extract PretensionPath from  MyPreFile
         mySub = 1
-        ' mySub ends one past the last backslash. For "C:\a\b.xlsx" (11 chars) the last "\" is at
+        ' mySub ends one past the last directory separator. For "C:\a\b.xlsx" (11 chars) the last "\" is at
         ' 5, so mySub is 6, the path is Left(…, 4) = "C:\a" with no trailing backslash, and the
         ' file name is Right(…, 6) = "b.xlsx".
         FileLen = Len(MyPreFile)
         Do
-            BlenLen = InStr(mySub, MyPreFile, "\")
+            BlenLen = InStr(mySub, MyPreFile, IO.Path.DirectorySeparatorChar)
             If BlenLen = 0 Then Exit Do
             mySub = BlenLen + 1
         Loop
-        ' mySub stays 1 when the name holds no backslash, and then the labels keep their previous
+        ' mySub stays 1 when the name holds no separator, and then the labels keep their previous
         ' text.
         If mySub > 1 Then
             PretensionPath = Microsoft.VisualBasic.Left(MyPreFile, mySub - 2)

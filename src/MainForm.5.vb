@@ -565,9 +565,9 @@ exit_do:
 
         FillLoads()
 
-        ' FileStatus and Loading change only on this path. The error path leaves both as they
-        ' were.
-        FileStatus = "Loaded"
+        ' PretensionStatus and Loading change only on this path. The error path leaves both as
+        ' they were.
+        PretensionStatus = "Loaded"
 
         Loading = False
 

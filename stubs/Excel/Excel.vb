@@ -342,9 +342,10 @@ Public Class Range
             Dim number As Double
             If value Is Nothing OrElse TypeOf value Is String AndAlso CStr(value) = "" Then
                 content = Blank.Value
+            ElseIf TypeOf value Is String AndAlso Double.TryParse(CStr(value), NumberStyles.Float Or NumberStyles.AllowThousands, CultureInfo.CurrentCulture, number) Then
+                content = number
             ElseIf TypeOf value Is String Then
-                content = If(Double.TryParse(CStr(value), NumberStyles.Float Or NumberStyles.AllowThousands, CultureInfo.CurrentCulture, number),
-                             number, CStr(value))
+                content = CStr(value)
             ElseIf TypeOf value Is Boolean Then
                 content = CBool(value)
             ElseIf TypeOf value Is Date Then

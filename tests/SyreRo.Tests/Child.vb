@@ -99,7 +99,10 @@ Friend Class Child
                     Console.WriteLine("FAILED: " & If(ex.InnerException, ex).ToString())
                     Environment.Exit(1)
                 End Try
+                ' Closing ends the program (Form1_FormClosing); a window the program left disabled
+                ' does not close, and then the test ends it.
                 form.Close()
+                Environment.Exit(0)
             End Sub
         starter.Start()
         SyreRo.My.MyApplication.Main(New String() {})

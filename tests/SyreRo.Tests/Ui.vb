@@ -91,7 +91,9 @@ Friend Class Ui
     Private Shared Sub Watch(sender As Object, e As EventArgs)
         Dim window = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not Answered.Contains(f))
         If window Is Nothing Then Return
+        ' The program reuses its file dialog, so a window counts as new each time it shows.
         Answered.Add(window)
+        AddHandler window.VisibleChanged, Sub() Answered.Remove(window)
         Dim text = TextOf(window).Replace(vbCr, " ").Replace(vbLf, " ")
         Console.WriteLine("DIALOG " & text)
         Shown.Add(text)

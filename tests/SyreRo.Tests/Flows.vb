@@ -1,0 +1,36 @@
+Imports System.IO
+Imports ExampleModels.Models
+
+''' <summary>Steps that many tests take first, done as a user does them.</summary>
+Friend Module Flows
+    Function InWork(file As String) As String
+        Return Path.Combine(Child.Work, file)
+    End Function
+
+    ''' <summary>
+    ''' Loads a BRIDGframe model with its Load button; the first run asks for the folder. The tab
+    ''' control, which has the focus at start, loses it to the dialog, and its LostFocus handler
+    ''' reports that no SyreRo model is loaded yet.
+    ''' </summary>
+    Sub LoadBRIDGframe(Optional file As String = BRIDGframeFile, Optional firstRun As Boolean = True)
+        Ui.Reply("SyreRo Model Speadsheet NOT Found (Case 91)")
+        If firstRun Then Ui.ChooseFolder("Select Folder where BRIDGframe", Child.Work)
+        Ui.ChooseFile("Open BRIDGframe Excel Model", InWork(file))
+        Ui.Click(Ui.Main.cmdLoad)
+    End Sub
+
+    ''' <summary>
+    ''' Loads a SyreRo model with its Load button; the first run asks for the folder and offers
+    ''' the example download, which is declined. Unlicensed, the design location is fixed. The
+    ''' tests that need a licensed branch set Valid themselves.
+    ''' </summary>
+    Sub LoadSyreRo(Optional file As String = Nothing, Optional firstRun As Boolean = True)
+        If firstRun Then
+            Ui.ChooseFolder("Select / Create Folder to Save Excel Model Files", Child.Work)
+            Ui.Reply("Click OK to Download Example Workbook", DialogResult.Cancel)
+        End If
+        Ui.ChooseFile("Open SyreRo Excel Model", InWork(If(file, SyreRoFile(CurrentVersion))))
+        If SyreRo.Valid <> "Y" Then Ui.Reply("Demo Mode, Design Restricted to 1 Location")
+        Ui.Click(Ui.Main.cmdLoadPretension)
+    End Sub
+End Module

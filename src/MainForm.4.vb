@@ -222,7 +222,7 @@ Partial Friend Class MainForm
         ProgressBar1.Visible = True
         lbProgress.Visible = True
 
-        Client.DownloadFileAsync(New Uri("https://downloads.example/downloads4/SyreRo Example v" & ModelVersion & ".zip"), FilePath & "/SyreRo Example v" & ModelVersion & ".zip")
+        Client.DownloadFileAsync(New Uri(My.Settings.DownloadAddress & "SyreRo Example v" & ModelVersion & ".zip"), FilePath & "/SyreRo Example v" & ModelVersion & ".zip")
 
     End Sub
 

@@ -41,8 +41,8 @@ Public Module Models
         End Using
     End Sub
 
-    ' Values go down the column from address (Nothing leaves a cell empty, "=..." is a formula);
-    ' name, when given, is defined for the workbook at address.
+    ' Values go down the column from address (Nothing or "" leaves a cell empty, "=..." is a
+    ' formula); name, when given, is defined for the workbook at address.
     Private Sub Put(sheet As IXLWorksheet, address As String, name As String, ParamArray values As Object())
         If name <> "" Then sheet.Workbook.DefinedNames.Add(name, sheet.Range(address, address))
         Dim cell = sheet.Cell(address)
@@ -50,7 +50,7 @@ Public Module Models
             If TypeOf value Is String AndAlso CStr(value).StartsWith("=") Then
                 cell.FormulaA1 = CStr(value)
             ElseIf TypeOf value Is String Then
-                cell.Value = CStr(value)
+                If CStr(value) <> "" Then cell.Value = CStr(value)
             ElseIf value IsNot Nothing Then
                 cell.Value = CDbl(value)
             End If
@@ -66,12 +66,17 @@ Public Module Models
         FreeRow(sheet) = row + Math.Max(values.Length, 1)
     End Sub
 
-    ' The absolute address of a defined name, or of a cell below it, for formulas.
-    Private Function Ref(book As XLWorkbook, name As String, Optional rowsBelow As Integer = 0) As String
+    ' The cell of a defined name, or a cell below it.
+    Private Function NamedCell(book As XLWorkbook, name As String, Optional rowsBelow As Integer = 0) As IXLCell
         Dim defined As IXLDefinedName = Nothing
         book.DefinedNames.TryGetValue(name, defined)
-        Dim area = defined.Ranges.First()
-        Return "'" & area.Worksheet.Name & "'!" & area.FirstCell().CellBelow(rowsBelow).Address.ToStringFixed()
+        Return defined.Ranges.First().FirstCell().CellBelow(rowsBelow)
+    End Function
+
+    ' The absolute address of such a cell, for formulas.
+    Private Function Ref(book As XLWorkbook, name As String, Optional rowsBelow As Integer = 0) As String
+        Dim cell = NamedCell(book, name, rowsBelow)
+        Return "'" & cell.Worksheet.Name & "'!" & cell.Address.ToStringFixed()
     End Function
 
     ' A sheet that cmdPrint can print: a title in A1, P1 columns wide and P2 rows high.
@@ -124,7 +129,7 @@ Public Module Models
                 Add(define, "Sdepth" & span, 225)
                 Add(define, "YMS" & span, 28000)
                 Add(define, "Span" & span & "I", 0.45)
-                Add(define, "SuperW" & span, 1200)
+                Add(define, "SuperW" & span, 1250)
             Next
 
             ' Deck type of spans 1 to 3 in D3:D5: "3" is a concrete deck on pretensioned girders.
@@ -306,7 +311,7 @@ Public Module Models
             Add(strMid, "Assume2", 260)
             Dim strEnds = Printable(book, "STR ENDS")
             Put(strEnds, "B3", "NmbrStrands2")
-            Put(strEnds, If(older, "C3", "B3"), "", 2, 0, 0)
+            Put(strEnds, If(older, "C3", "B3"), "", If(older, 4, 2), 0, 0)
             FreeRow(strEnds) = 7
             Add(strEnds, "DistStrands2", 110, 0, 0)
             Add(strEnds, "SpStrands2", 5, 0, 0)
@@ -410,11 +415,10 @@ Public Module Models
             For Each name In {"BPos", "BNeg", "ShearULS", "LLnegS", "ShearFLS", "LLnegS2", "BrakPS", "BrakNS", "PedPS", "PedNS"}
                 Add(live, name, 0, 0, 0)
             Next
-            For Each name In {"PedPMcS", "PedNMcS"}
-                Add(live, name, 0, 0)
-            Next
-            For Each name In {"PedPMcA", "PedNMcA", "PedPScM", "PedPScA", "PedNScM", "PedNScA"}
-                Add(live, name, 0)
+            ' The pedestrian case's corresponding shears and axials lie in the rows below its force.
+            For Each name In {("PedPMcS", "PedPM", 1), ("PedPMcA", "PedPM", 3), ("PedNMcS", "PedNM", 1), ("PedNMcA", "PedNM", 3),
+                              ("PedPScM", "PedPS", 1), ("PedPScA", "PedPS", 2), ("PedNScM", "PedNS", 1), ("PedNScA", "PedNS", 2)}
+                book.DefinedNames.Add(name.Item1, NamedCell(book, name.Item2, name.Item3).AsRange())
             Next
             ' K, WIND, DSETT, EQ and SOIL: three girders' results, 10, 5 or 8 rows apart.
             Dim k = book.AddWorksheet("K")

@@ -59,10 +59,27 @@ Friend Class Ui
             End Sub})
     End Sub
 
-    ''' <summary>Opens the button's tab and clicks it.</summary>
+    ''' <summary>Clicks a tab's header, which gives the tab strip the focus.</summary>
+    Public Shared Sub OpenTab(page As TabPage)
+        Main.SSTab1.SelectedTab = page
+        Main.SSTab1.Focus()
+    End Sub
+
+    ''' <summary>Clicks the button, on its tab; the click takes the focus.</summary>
     Public Shared Sub Click(button As Button)
         Main.SSTab1.SelectedTab = PageOf(button)
+        button.Focus()
         button.PerformClick()
+    End Sub
+
+    ''' <summary>Lets the program work (a download, say) until condition holds.</summary>
+    Public Shared Sub Until(condition As Func(Of Boolean), what As String)
+        Dim deadline = Now.AddSeconds(60)
+        Do Until condition()
+            Assert.True(Now < deadline, "timed out waiting for " & what)
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
     End Sub
 
     Public Shared Function PageOf(control As Control) As TabPage

@@ -1,0 +1,54 @@
+Imports ClosedXML.Excel
+Imports ExampleModels.Models
+
+Public Class ImportTests
+    Private Shared Sub ImportModel(file As String)
+        Ui.ChooseFile("Open SyreRo Excel Model", InWork(file))
+        Ui.Click(Ui.Main.cmdImport)
+    End Sub
+
+    <Fact>
+    Public Sub ImportCopiesAnOlderModelByItsVersion()
+        If Child.Run(Me) Then Return
+        LoadBRIDGframe()
+        LoadSyreRo()
+        Ui.Reply("Demo Mode, Design Restricted to 1 Location")
+        Ui.Reply("File Imported - All Tabs Must be Synchronized to Finalize")
+        ImportModel(SyreRoFile(OlderVersion))
+        With Ui.Main
+            Assert.Equal("Old Creek Bridge", .xlBook.Worksheets("INFO").Range("Project").Value)
+            Assert.Equal(CurrentVersion, .xlBook.Worksheets("INFO").Range("Project").Offset(6, 0).Text)
+            Assert.True(.obIntGirder.Checked)
+            Assert.Equal("I-1600", .comboNG.Text)
+            Assert.Equal("160", .tbSM4.Text)
+            Assert.Equal("12", .tb1D4a.Text)
+            Assert.True(.ob3D2.Checked)
+            ' Before 3.0.42 the debonded strand counts sat one column to the right.
+            Assert.Equal("4", .tb2D1.Text)
+            Assert.True(.Enabled)
+        End With
+    End Sub
+
+    <Fact>
+    Public Sub ImportIsRefusedWithNoModelLoaded()
+        If Child.Run(Me) Then Return
+        Ui.Reply("A Current Version of Model Must be Loaded to Receive Import")
+        Ui.Reply("SyreRo Model Speadsheet NOT Found (Case 91)")
+        Ui.Click(Ui.Main.cmdImport)
+    End Sub
+
+    <Fact>
+    Public Sub ModelOfVersionZeroIsTooOldToImport()
+        If Child.Run(Me) Then Return
+        Using book As New XLWorkbook(InWork(SyreRoFile(OlderVersion)))
+            book.Worksheet("INFO").Cell("B9").Value = "0.9.1"
+            book.SaveAs(InWork("Ancient.xlsx"))
+        End Using
+        LoadBRIDGframe()
+        LoadSyreRo()
+        Ui.Reply("Model is Too Old to Import")
+        ImportModel("Ancient.xlsx")
+        Assert.True(Ui.Main.Enabled)
+        Assert.Equal("Example Creek Bridge", Ui.Main.xlBook.Worksheets("INFO").Range("Project").Value)
+    End Sub
+End Class

@@ -498,7 +498,8 @@ Public Module Models
                                ("ENDS2", "AssumeENDS2"), ("GR12", "AssumeGR12"), ("GR22", "AssumeGR22"), ("GR32", "AssumeGR32"), ("BONDED2", "AssumeBONDED2"),
                                ("2BONDED2", "STRBONDED2"), ("3BONDED2", "STRBONDED_3"), ("VOID2", "AssumeVOID2"), ("SUPPORT2", "AssumeSUPPORT2")}
                 Converging(book, ws1, "Check" & sheet.Item1, sheet.Item2, 100)
-                Add(ws1, "Err" & sheet.Item1, 0)
+                ' The transfer stage errs below 72 % jacking force, as Design 2's check does.
+                Add(ws1, "Err" & sheet.Item1, If(sheet.Item1 = "ENDS2", "=IF(" & Ref(book, "JackingForce2") & "<0.72,1,0)", CObj(0)))
                 Add(ws1, "Err" & sheet.Item1 & "B", 0)
             Next
             Add(ws1, "CheckULS", "=1700+0.05*(" & Ref(book, "AssumeULS") & "-1700)")

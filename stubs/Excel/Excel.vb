@@ -209,7 +209,9 @@ Public Class Worksheet
         End Get
     End Property
 
+    ' As in Excel, a hidden sheet cannot be activated.
     Public Sub Activate()
+        If Visible <> XlSheetVisibility.xlSheetVisible Then Throw Error1004("Activate method of Worksheet class failed")
         Book.ActiveSheet = Me
     End Sub
 

@@ -17,17 +17,20 @@ Friend Class Child
     ' In the child: which run of the test this is (1, 2 ...), and the folder holding the models.
     Public Shared Phase As Integer
     Public Shared Work As String
+    ' In the test host: the folder of the last test run.
+    Public Shared Folder As String
 
     ''' <summary>
     ''' In the test host: runs the calling test's body in a child process (runs times, sharing
-    ''' one settings folder) and returns True once each run passed. The body must end with the
-    ''' program still open, unless ending names the last message it shows before the program
-    ''' ends. In the child: returns False, so the body runs.
+    ''' one settings folder and one copy of the models, kept in Folder) and returns True once each
+    ''' run passed. The body must end with the program still open, unless ending names the last
+    ''' output (a message shown, say) before the program ends. In the child: returns False, so the
+    ''' body runs.
     ''' </summary>
     Public Shared Function Run(test As Object, Optional runs As Integer = 1, Optional ending As String = "",
                                Optional siteUrl As String = Nothing, <CallerMemberName> Optional method As String = "") As Boolean
         If Work IsNot Nothing Then Return False
-        Dim folder = Path.Combine(Path.GetTempPath(), "SyreRo.Tests", Guid.NewGuid().ToString("N"))
+        Folder = Path.Combine(Path.GetTempPath(), "SyreRo.Tests", Guid.NewGuid().ToString("N"))
         For Each file In Directory.GetFiles(Models.Value)
             Directory.CreateDirectory(folder)
             IO.File.Copy(file, Path.Combine(folder, Path.GetFileName(file)))
@@ -45,7 +48,8 @@ Friend Class Child
                 Dim log = output.Result & errors.Result
                 Assert.True(finished AndAlso child.ExitCode = 0, "run " & phase & " failed:" & vbLf & log)
                 If phase = runs AndAlso ending <> "" Then
-                    Assert.True(log.Contains("DIALOG " & ending), "the program did not end after """ & ending & """:" & vbLf & log)
+                    Assert.True(log.Contains(ending), "the program did not end after """ & ending & """:" & vbLf & log)
+                    Assert.False(log.Contains("PASSED"), "the program did not end by itself:" & vbLf & log)
                 Else
                     Assert.True(log.Contains("PASSED"), "run " & phase & " did not finish:" & vbLf & log)
                 End If

@@ -33,4 +33,30 @@ Friend Module Flows
         If SyreRo.Valid <> "Y" Then Ui.Reply("Demo Mode, Design Restricted to 1 Location")
         Ui.Click(Ui.Main.cmdLoadPretension)
     End Sub
+
+    ''' <summary>
+    ''' Synchronizes a tab as a user does: its header, one of its boxes (leaving the tab strip
+    ''' enables the Synchronize buttons the stage needs), then its Synchronize button.
+    ''' </summary>
+    Sub Synchronize(button As Button)
+        Dim page = Ui.PageOf(button)
+        Ui.OpenTab(page)
+        Boxes(page).First().Focus()
+        Ui.Click(button)
+    End Sub
+
+    Function Boxes(parent As Control) As IEnumerable(Of TextBox)
+        Return parent.Controls.OfType(Of TextBox)().Concat(parent.Controls.Cast(Of Control)().SelectMany(AddressOf Boxes))
+    End Function
+
+    ''' <summary>Loads both example models and synchronizes Input and Properties 1 to 3.</summary>
+    Sub SynchronizeInputAndProperties()
+        LoadBRIDGframe()
+        LoadSyreRo()
+        Synchronize(Ui.Main.cmdSyncI)
+        Synchronize(Ui.Main.cmdSyncP1)
+        Synchronize(Ui.Main.cmdSyncP2)
+        Synchronize(Ui.Main.cmdSyncP3)
+    End Sub
 End Module
+

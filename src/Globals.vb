@@ -11,7 +11,7 @@ Module Globals
     Public FilePath As String
     ' Password passed when Input unprotects and protects its sheets.
     Public PW As String = "SHEET_PASSWORD_PLACEHOLDER"
-    ' True while the form is closing, so that SSTab1_LostFocus leaves the tabs alone.
+    ' Set while the form closes and cleared once a SyreRo model has loaded (SSTab1_LostFocus).
     Public Loading As Boolean
 
     Public Info_NotValid As String = "Information Not Valid - Design 3 Not Synchronized"

@@ -73,7 +73,7 @@ FileExit:
 		Else
 			Exit Sub
 		End If
-		' SlashLast ends one past the last directory separator. For "C:\M\a.xlsm" (length 11) it ends at 6,
+		' SlashLast ends one past the last separator. For "C:\M\a.xlsm" (length 11) it ends at 6,
 		' so the path is Left(4) = "C:\M" and the name is Right(6) = "a.xlsm".
 		SlashLast = 1
 		Length = Len(MyFile)

@@ -88,7 +88,7 @@ Partial Friend Class MainForm
 
         ' extract PretensionPath from  MyPreFile
         mySub = 1
-        ' mySub ends one past the last directory separator. For "C:\a\b.xlsx" (11 chars) the last "\" is at
+        ' mySub ends one past the last separator. For "C:\a\b.xlsx" (11 chars) the last "\" is at
         ' 5, so mySub is 6, the path is Left(…, 4) = "C:\a" with no trailing backslash, and the
         ' file name is Right(…, 6) = "b.xlsx".
         FileLen = Len(MyPreFile)

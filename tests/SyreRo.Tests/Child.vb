@@ -31,14 +31,14 @@ Friend Class Child
                                Optional siteUrl As String = Nothing, <CallerMemberName> Optional method As String = "") As Boolean
         If Work IsNot Nothing Then Return False
         Folder = Path.Combine(Path.GetTempPath(), "SyreRo.Tests", Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Folder)
         For Each file In Directory.GetFiles(Models.Value)
-            Directory.CreateDirectory(folder)
-            IO.File.Copy(file, Path.Combine(folder, Path.GetFileName(file)))
+            IO.File.Copy(file, Path.Combine(Folder, Path.GetFileName(file)))
         Next
         For phase = 1 To runs
-            Dim start As New ProcessStartInfo("mono", String.Join(" ", {Quote(New Uri(Assembly.GetExecutingAssembly().CodeBase).LocalPath), test.GetType().FullName, method, CStr(phase), Quote(folder), If(siteUrl, Site.Value)})) With {
+            Dim start As New ProcessStartInfo("mono", String.Join(" ", {Quote(New Uri(Assembly.GetExecutingAssembly().CodeBase).LocalPath), test.GetType().FullName, method, CStr(phase), Quote(Folder), If(siteUrl, Site.Value)})) With {
                 .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
-            start.EnvironmentVariables("XDG_DATA_HOME") = Path.Combine(folder, "settings")
+            start.EnvironmentVariables("XDG_DATA_HOME") = Path.Combine(Folder, "settings")
             start.EnvironmentVariables("MONO_IOMAP") = "all"
             Using child = Process.Start(start)
                 Dim errors = child.StandardError.ReadToEndAsync()
@@ -63,9 +63,9 @@ Friend Class Child
     End Function
 
     Private Shared Function BuildModels() As String
-        Dim folder = Path.Combine(Path.GetTempPath(), "SyreRo.Tests", "models-" & Process.GetCurrentProcess().Id)
-        ExampleModels.Models.Build(folder)
-        Return folder
+        Dim models = Path.Combine(Path.GetTempPath(), "SyreRo.Tests", "models-" & Process.GetCurrentProcess().Id)
+        ExampleModels.Models.Build(models)
+        Return models
     End Function
 
     ' The vendor-site stand-in: the example models' site folder served on a free loopback port.

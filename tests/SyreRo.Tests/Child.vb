@@ -63,9 +63,9 @@ Friend Class Child
     End Function
 
     Private Shared Function BuildModels() As String
-        Dim models = Path.Combine(Path.GetTempPath(), "SyreRo.Tests", "models-" & Process.GetCurrentProcess().Id)
-        ExampleModels.Models.Build(models)
-        Return models
+        Dim target = Path.Combine(Path.GetTempPath(), "SyreRo.Tests", "models-" & Process.GetCurrentProcess().Id)
+        ExampleModels.Models.Build(target)
+        Return target
     End Function
 
     ' The vendor-site stand-in: the example models' site folder served on a free loopback port.

@@ -21,16 +21,16 @@ Friend Module Flows
 
     ''' <summary>
     ''' Loads a SyreRo model with its Load button; the first run asks for the folder and offers
-    ''' the example download, which is declined. Unlicensed, the design location is fixed. The
-    ''' tests that need a licensed branch set Valid themselves.
+    ''' the example download, which is declined. Unlicensed, a model that loads has its design
+    ''' location fixed. The tests that need a licensed branch set Valid themselves.
     ''' </summary>
-    Sub LoadSyreRo(Optional file As String = Nothing, Optional firstRun As Boolean = True)
+    Sub LoadSyreRo(Optional file As String = Nothing, Optional firstRun As Boolean = True, Optional loads As Boolean = True)
         If firstRun Then
             Ui.ChooseFolder("Select / Create Folder to Save Excel Model Files", Child.Work)
             Ui.Reply("Click OK to Download Example Workbook", DialogResult.Cancel)
         End If
         Ui.ChooseFile("Open SyreRo Excel Model", InWork(If(file, SyreRoFile(CurrentVersion))))
-        If SyreRo.Valid <> "Y" Then Ui.Reply("Demo Mode, Design Restricted to 1 Location")
+        If loads AndAlso SyreRo.Valid <> "Y" Then Ui.Reply("Demo Mode, Design Restricted to 1 Location")
         Ui.Click(Ui.Main.cmdLoadPretension)
     End Sub
 

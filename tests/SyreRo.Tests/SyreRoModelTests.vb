@@ -63,11 +63,8 @@ Public Class SyreRoModelTests
             book.SaveAs(InWork("Other.xlsx"))
         End Using
         LoadBRIDGframe()
-        Ui.ChooseFolder("Select / Create Folder to Save Excel Model Files", Child.Work)
-        Ui.Reply("Click OK to Download Example Workbook", DialogResult.Cancel)
-        Ui.ChooseFile("Open SyreRo Excel Model", InWork("Other.xlsx"))
         Ui.Reply("File Loaded is Not a SyreRo Model")
-        Ui.Click(Ui.Main.cmdLoadPretension)
+        LoadSyreRo("Other.xlsx", loads:=False)
         Assert.Equal("", Ui.Main.tbGeo1.Text)
     End Sub
 
@@ -75,11 +72,8 @@ Public Class SyreRoModelTests
     Public Sub ModelOfAnotherVersionIsObsolete()
         If Child.Run(Me) Then Return
         LoadBRIDGframe()
-        Ui.ChooseFolder("Select / Create Folder to Save Excel Model Files", Child.Work)
-        Ui.Reply("Click OK to Download Example Workbook", DialogResult.Cancel)
-        Ui.ChooseFile("Open SyreRo Excel Model", InWork(SyreRoFile(OlderVersion)))
         Ui.Reply("Model is Obsolete - Version " & CurrentVersion & " Required", DialogResult.Cancel)
-        Ui.Click(Ui.Main.cmdLoadPretension)
+        LoadSyreRo(SyreRoFile(OlderVersion), loads:=False)
         Assert.Equal("", Ui.Main.tbGeo1.Text)
     End Sub
 

@@ -5,7 +5,6 @@
 ' output as plain text. See README.md.
 Imports System.Globalization
 Imports System.Runtime.InteropServices
-Imports System.Text.RegularExpressions
 Imports ClosedXML.Excel
 
 Public Enum XlSheetVisibility
@@ -190,7 +189,6 @@ Public Class Window
 End Class
 
 Public Class Worksheet
-    Private Shared ReadOnly A1Reference As New Regex("^\$?([A-Z]{1,3})\$?([0-9]+)(?::\$?([A-Z]{1,3})\$?([0-9]+))?$", RegexOptions.IgnoreCase)
     Friend ReadOnly Book As Workbook
     Friend ReadOnly Sheet As IXLWorksheet
     Private _protected As Boolean
@@ -247,21 +245,20 @@ Public Class Worksheet
 
     Private Function Find(reference As String) As Range
         Dim key = reference.Trim()
-        Dim address = A1Reference.Match(key)
-        If address.Success Then
-            Dim first = Sheet.Cell(address.Groups(1).Value & address.Groups(2).Value).Address
-            Dim last = If(address.Groups(3).Success, Sheet.Cell(address.Groups(3).Value & address.Groups(4).Value).Address, first)
-            Return New Range(Me, first.RowNumber, first.ColumnNumber, last.RowNumber, last.ColumnNumber)
-        End If
+        ' An address is one or two cells of the sheet; "YMS1", past column XFD, is a name.
+        Dim corners = key.Replace("$", "").Split(":"c)
+        If corners.Length <= 2 AndAlso corners.All(AddressOf XLHelper.IsValidA1Address) Then Return Span(Sheet.Range(key).RangeAddress)
         Dim name As IXLDefinedName = Nothing
         If Sheet.DefinedNames.TryGetValue(key, name) OrElse Sheet.Workbook.DefinedNames.TryGetValue(key, name) Then
             Dim area = name.Ranges.FirstOrDefault()
-            If area IsNot Nothing AndAlso area.Worksheet Is Sheet Then
-                Return New Range(Me, area.RangeAddress.FirstAddress.RowNumber, area.RangeAddress.FirstAddress.ColumnNumber,
-                                 area.RangeAddress.LastAddress.RowNumber, area.RangeAddress.LastAddress.ColumnNumber)
-            End If
+            If area IsNot Nothing AndAlso area.Worksheet Is Sheet Then Return Span(area.RangeAddress)
         End If
         Throw Error1004("Method 'Range' of object '_Worksheet' failed: " & reference)
+    End Function
+
+    Private Function Span(address As IXLRangeAddress) As Range
+        Return New Range(Me, address.FirstAddress.RowNumber, address.FirstAddress.ColumnNumber,
+                         address.LastAddress.RowNumber, address.LastAddress.ColumnNumber)
     End Function
 
     ' The print area as plain text: the headers, each row's cell texts, then the footers.

@@ -4,7 +4,7 @@ Imports System.Reflection
 ''' Drives MainForm as a user does, in the child process: opens a control's tab, clicks, types,
 ''' and answers the modal windows the program opens (message boxes, the folder and file dialogs)
 ''' from a timer, which keeps ticking inside their modal loops. Each window met is written to the
-''' output as "DIALOG text" and kept in Shown.
+''' output as "DIALOG text".
 ''' </summary>
 Friend Class Ui
     Private Const Hidden = BindingFlags.NonPublic Or BindingFlags.Instance
@@ -18,7 +18,6 @@ Friend Class Ui
     Private Shared ReadOnly Unexpected As New List(Of String)
     Private Shared ReadOnly Answered As New HashSet(Of Form)
     Private Shared Watcher As Timer
-    Public Shared ReadOnly Shown As New List(Of String)
     Public Shared Main As SyreRo.MainForm
 
     Friend Shared Sub Start(form As SyreRo.MainForm)
@@ -113,7 +112,6 @@ Friend Class Ui
         AddHandler window.VisibleChanged, Sub() Answered.Remove(window)
         Dim text = TextOf(window).Replace(vbCr, " ").Replace(vbLf, " ")
         Console.WriteLine("DIALOG " & text)
-        Shown.Add(text)
         Dim answer = Answers.FirstOrDefault(Function(a) text.Contains(a.Match))
         If answer Is Nothing Then
             Unexpected.Add(text)

@@ -148,6 +148,8 @@ On Error GoTo -1 ' 2/2018
             'Demo and Displays - Force Location to 0.5
             If tbDesignLocation.Text <> "0.5" Then
                 tbDesignLocation.Text = "0.5"
+                Loc = 0.5
+                Side = "L"
                 MsgBox("Demo Mode, Design Restricted to 0.5", MsgBoxStyle.Information, "BRIDGsteel")
             End If
 

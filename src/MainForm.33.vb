@@ -14,7 +14,7 @@ Partial Friend Class MainForm
 
         ' The loaded workbook xlBook is the destination, so nothing can be imported until a model
         ' is loaded.
-        If FileStatus <> "Loaded" Then
+        If PretensionStatus <> "Loaded" Then
             Mess = "A Current Version of Model Must be Loaded to Receive Import"
             MsgBox(Mess, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "SyreRo")
             Exit Sub

@@ -49,7 +49,7 @@ Public Class FileTabTests
     End Sub
 
     ' The shown folder, here the one the model was opened from, is kept as the default and asks
-    ' for no folder after a restart.
+    ' for no folder after a restart; the SyreRo folder, never set, still does.
     <Fact>
     Public Sub BRIDGframeDefaultPathIsKeptAfterRestart()
         If Child.Run(Me, runs:=2) Then Return
@@ -64,6 +64,7 @@ Public Class FileTabTests
             Assert.Equal(frames, Ui.Main.lbPath.Text.Trim())
             LoadBRIDGframe(Path.Combine("frames", BRIDGframeFile), firstRun:=False)
             Assert.Equal("Example Creek Bridge", Ui.Main.tbProject0.Text)
+            LoadSyreRo()
         End If
     End Sub
 

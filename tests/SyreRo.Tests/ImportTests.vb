@@ -30,11 +30,12 @@ Public Class ImportTests
     End Sub
 
     <Fact>
-    Public Sub ImportIsRefusedWithNoModelLoaded()
+    Public Sub ImportIsRefusedWithNoSyreRoModelLoaded()
         If Child.Run(Me) Then Return
+        LoadBRIDGframe()
         Ui.Reply("A Current Version of Model Must be Loaded to Receive Import")
-        Ui.Reply("SyreRo Model Speadsheet NOT Found (Case 91)")
         Ui.Click(Ui.Main.cmdImport)
+        Assert.True(Ui.Main.Visible)
     End Sub
 
     <Fact>

@@ -88,6 +88,9 @@ Public Class InputTests
             Ui.Click(.cmdSyncI)
             Assert.Equal("0.5", .tbDesignLocation.Text)
             Assert.False(.cmdSyncI.Enabled)
+            ' The forces are those at 0.5 too, not at the 0.7 that was typed.
+            Assert.Equal(0.5, CDbl(.xlBook.Worksheets("WS1").Range("Location").Value))
+            Assert.Equal(Format(BRIDGframeForce("LIVE", "MaxLSuper", 5, 2, 0), "####0.0"), .tb3L11.Text)
         End With
     End Sub
 

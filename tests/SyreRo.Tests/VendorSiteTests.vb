@@ -59,6 +59,7 @@ Public Class VendorSiteTests
         Assert.Null(SyreRo.ModelVersion)
         Assert.Contains("License Status Demo", Ui.Main.Label7.Text)
         LoadBRIDGframe()
+        LoadSyreRo()
         Ui.Reply("Connection with vendor-site.example NOT Made")
         Ui.Click(Ui.Main.cmdImport)
     End Sub

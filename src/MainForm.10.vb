@@ -97,6 +97,13 @@ On Error GoTo -1 ' 2/2018
                 Dim LMsgStr2 As Decimal = Format(ww.Range("LStage2").Value, "0.000")
                 Dim LMsgStr3 As Decimal = Format(ww.Range("LStage2").Offset(1, 0).Value, "0.000")
 
+                If Loc < LMsgStr2 Or Loc > LMsgStr3 Then
+                    Lmsg = "Design Location must be between " & LMsgStr2 & " and " & LMsgStr3
+                    Lmsg = Lmsg & vbCr & "when Design Stage 2 is selected"
+                    Ierror = SyncIError(Lmsg)
+                    IFactor = -1 'force error
+                End If
+
                 'Stage 3
             ElseIf obStage3.Checked = True Then
                 If ws.Range("Stage1").Value <> "1" Then
@@ -163,7 +170,7 @@ On Error GoTo -1 ' 2/2018
             Else
                 LLoc = Val(tbOtherLocation.Text) ' 9/2019
                 Lmsg = "Other Location must be between 0.0 and 1.0"
-                If LLoc < 0 Or LLoc > 1 Then
+                If Not IsNumeric(tbOtherLocation.Text) Or LLoc < 0 Or LLoc > 1 Then
                     Ierror = SyncIError(Lmsg)
                     IFactor = -1 'force error
                 End If

@@ -42,6 +42,7 @@ Partial Friend Class MainForm
             wi.Range("Ginfo").Offset(1, 0).Value = wf.Range("S1F3").Value
             wi.Range("Ginfo").Offset(2, 0).Value = wf.Range("S1F4").Value
             wi.Range("Materials").Offset(7, 0).Value = wd.Range("ClassCD1").Value
+            wi.Range("Materials").Offset(8, 0).Value = wd.Range("ClassC1").Value
             ws2.Range("DCdensity").Value = wd.Range("CDDen1").Value
             ws2.Range("GCdensity").Value = wd.Range("CGDen1").Value
             ws2.Range("DeckT").Value = wd.Range("Sdepth1").Value

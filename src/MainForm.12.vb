@@ -159,6 +159,7 @@ Partial Friend Class MainForm
         wsLive.Range("PedNS").Value = Interpolate("PED", "MaxPSuper", 13)
         wsLive.Range("PedNScM").Value = Interpolate("PED", "MaxPSuper", 14)
         wsLive.Range("PedNScA").Value = Interpolate("PED", "MaxPSuper", 15)
+        wsLive.Protect(Password:="X1ol0O{Abz2TdQ%72mD")
 
         lb3_1.Text = "Calculating Forces on K"
         wsFrame = xlFrame.Worksheets("TEMPE&C")

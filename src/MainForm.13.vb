@@ -143,6 +143,7 @@ L0:
                 End
         End Select
         wi.Protect("SHEET_PASSWORD_PLACEHOLDER")
+        ws.Protect("SHEET_PASSWORD_PLACEHOLDER")
     End Sub
     Function SyncP2Error(ByVal EM As String) As Boolean
         MsgBox(EM, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "SyreRo")

@@ -118,6 +118,7 @@ ErrorHandler:
         End Select
         wi.Protect("<sheet-password>")
         ws.Protect("<sheet-password>")
+        ww.Protect("<sheet-password>")
     End Sub
     ''' <summary>
     ''' This always returns True after the message, so a caller's flag is set.

@@ -104,6 +104,7 @@ Partial Friend Class MainForm
       bSyncP3Error = SyncP3Error(Text1)
       Text1 = "Correct Errors Reported"
     End If
+    ws.Protect(Password:="SHEET_PASSWORD_PLACEHOLDER")
     ' From here ws refers to SECT1, so the Protect calls below apply to SECT1.
     ws = xlBook.Worksheets("SECT1")
     lb4D1.Text = Format((ws.Range("DECKbe").Value), "####0.0")

@@ -61,7 +61,7 @@ Partial Friend Class MainForm
         ws.Range("LperMeter").Offset(6, 0).Value = lb1LU4.Text
         ' Any span other than 1, 2 or 3, including blank (Val gives 0), shows a message and leaves
         ' before any completed-structure factor is written, and the status label and tab are left
-        ' unchanged.
+        ' unchanged; the sheets are protected again.
         If Val(coSpan.Text) = 1 Then
             ws.Range("LperMeter").Offset(0, 1).Value = wf.Range("_UDL11").Value
             ws.Range("LperMeter").Offset(1, 1).Value = wf.Range("_UDL21").Value
@@ -88,6 +88,9 @@ Partial Friend Class MainForm
             ws.Range("LperMeter").Offset(6, 1).Value = wf2.Range("USIDL43").Value
         Else
             MsgBox("Invalid Span Entered", MsgBoxStyle.Exclamation, "BRIDGsteel")
+            ws.Protect(Password:="<worksheet-password>")
+            ws1.Protect(Password:="<worksheet-password>")
+            ww.Protect(Password:="<worksheet-password>")
             Exit Sub
         End If
 
@@ -175,7 +178,7 @@ Partial Friend Class MainForm
         End If
 
         ws.Protect(Password:="<worksheet-password>")
-        wd.Protect(Password:="<worksheet-password>")
+        ws1.Protect(Password:="<worksheet-password>")
         ww.Protect(Password:="<worksheet-password>")
 
         ' hasSyncError only changes when a check fails, so one bad entry anywhere keeps the sync

@@ -35,6 +35,7 @@ Partial Friend Class MainForm
 		md = "Live ULS3 Factor Is INVALID"
 		If Val(tb2L14.Text) * 1 < 0 Then errFlag = SyncL2Error(md)
 		ws.Range("LiveLFactors").Offset(2, 4).Value = tb2L14.Text
+		ws.Protect(Password:="X1ol0O{Abz2TdQ%72mD")
 		
 		ws = xlBook.Worksheets("K")
 		ws.Unprotect(Password:="X1ol0O{Abz2TdQ%72mD")

@@ -41,6 +41,7 @@ Partial Friend Class MainForm
         ws = xlBook.Worksheets("SECT1")
         ' Girder depth, read five rows below the Girder cell on SECT1. It is the upper limit for
         ' every strand distance checked below. A non-numeric cell here raises error 13.
+        TempError = "Depth of Girder is INVALID"
         i = ws.Range("Girder").Offset(5, 0).Value
         ws = xlBook.Worksheets("STR MID")
         ww = xlBook.Worksheets("WS1")

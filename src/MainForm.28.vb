@@ -210,7 +210,7 @@ ExitNow:
 
                 ' Increment now holds the maximum jacking force as a fraction, not a ULS delta.
                 ' The entry is capped at 75%: 80 becomes 0.75 and 70 becomes 0.70.
-                Increment = tb3D4b.Text
+                Increment = Val(tb3D4b.Text)
                 If Increment > 75 Then
                     Call MsgBox("Max. Jacking Force May Not Exceed 75", MsgBoxStyle.Information, "SyreRo")
                     Increment = 0.75
@@ -352,14 +352,14 @@ NoDesign:
                         SyncError = "Fix Errors Reported"
                     End If
                 End If
+            End If
 
-                'Check Live Load Deflection
-                If ww.range("ErrVIBR").Value > 0 Then
-                    MsgText = "See Error On VIBR Worksheet, Revise Design"
-                    MsgBox(MsgText, MsgBoxStyle.Information, "SyreRo")
-                    DesignError = True
-                    SyncError = "Fix Errors Reported"
-                End If
+            'Check Live Load Deflection
+            If ww.range("ErrVIBR").Value > 0 Then
+                MsgText = "See Error On VIBR Worksheet, Revise Design"
+                MsgBox(MsgText, MsgBoxStyle.Information, "SyreRo")
+                DesignError = True
+                SyncError = "Fix Errors Reported"
             End If
         End If
 

@@ -88,8 +88,9 @@ FileExit:
 			lbPath.Text = Strings.Left(MyFile, SlashLast - 2)
 			lbFilename.Text = Strings.Right(MyFile, (Length - SlashLast) + 1)
 
-			' From here errors are skipped and execution goes on with the next line, so a failure
-			' while opening the workbook or finding its DEFINE sheet no longer jumps to FileExit.
+			' While the processes are searched errors are skipped and execution goes on with the
+			' next line; a failure while opening the workbook or finding its DEFINE sheet jumps to
+			' FileExit again.
 			On Error Resume Next
 			Dim FileSpec, FileTitle As String
 			Dim WinExistFlag As Boolean
@@ -108,6 +109,7 @@ FileExit:
 			Me.Enabled = False
 			Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
 
+			On Error GoTo FileExit
 			If WinExistFlag = True Then
 				xlFrame = GetObject(MyFile)
 			Else
@@ -130,6 +132,7 @@ FileExit:
 FileExit:
 		Cursor.Current = System.Windows.Forms.Cursors.Default
 		Me.Show()
+		Me.Enabled = True
 		' Codes 429 and Case Else end the program. Code 432 clears the loaded state. Code 9 leaves
 		' the name and status unchanged.
 		Select Case Err.Number

@@ -113,9 +113,9 @@ Partial Friend Class MainForm
         ws.Range("tb4D2").Value = Format(Val(tb4D2.Text), "####0.0")
         If (Val(tb4D2.Text) * -1 < Val(tbSM7.Text) Or Val(tb4D2.Text) * -1 < Val(tbSE8.Text)) Then
             If Val(tbSM7.Text) > Val(tbSE8.Text) Then
-                ErrMessage = "Distance from Girder Bottom To Rebar Centroid (Design 4) Must Be <=" & Val(tbSE8.Text) * -1
-            Else
                 ErrMessage = "Distance from Girder Bottom To Rebar Centroid (Design 4) Must Be <=" & Val(tbSM7.Text) * -1
+            Else
+                ErrMessage = "Distance from Girder Bottom To Rebar Centroid (Design 4) Must Be <=" & Val(tbSE8.Text) * -1
             End If
             SyncFailed = SyncD5Error(ErrMessage)
         End If
@@ -153,7 +153,7 @@ Partial Friend Class MainForm
                 SyncFailed = SyncD5Error(ErrMessage)
             End If
             ErrMessage = "Deck Top To Top Rebar Centres (Design 4) Must be > 0"
-            If (Val(tb4D5.Text) > 0) And (Val(Val(tb4D5.Text) = 0) = True) Then
+            If (Val(tb4D9.Text) > 0) And (Val(Val(tb4D5.Text) = 0) = True) Then
                 SyncFailed = SyncD5Error(ErrMessage)
             End If
             ws.Range("tb4D5").Value = Format(Val(tb4D5.Text), "####0.0")
@@ -346,7 +346,7 @@ Partial Friend Class MainForm
                 End If
                 ws.Range("tb5D7").Value = Format(Val(tb5D7.Text), "####0.0")
                 If cb5D3.Checked = True Then
-                    ww.Range("cb5D3 ").Value = 1
+                    ww.Range("cb5D3").Value = 1
                 Else
                     ww.Range("cb5D3").Value = ""
                 End If
@@ -387,8 +387,8 @@ Again33:        'ITERATE FOR A (1 TIME OR MORE)
                 MsgText = MsgText & Chr(13) & "Press Cancel To Ignore"
                 ErrorReply = MsgBox(MsgText, MsgBoxStyle.OkCancel, "SyreRo")
                 ' MsgBox returns 1 for OK and 2 for Cancel. OK marks the sync as failed; Cancel
-                ' accepts the result and clears SyncFailed.
-                If ErrorReply = 1 Then SyncFailed = True : ErrMessage = "Unable To Coverge - Correct Errors Reported" Else SyncFailed = False
+                ' accepts the result, and SyncFailed keeps any earlier input error.
+                If ErrorReply = 1 Then SyncFailed = True : ErrMessage = "Unable To Coverge - Correct Errors Reported"
                 GoTo ExitA33
             End If
             ' Only one assumption is updated per pass. toggle starts at 0, so the first update
@@ -659,15 +659,15 @@ Exit712:
                     If ErrorReply = 1 Then SyncFailed = True : ErrMessage = "Unable to Coverge - Correct Errors Reported" Else SyncFailed = False
                 End If
 
-                ' This prompt runs even when the one above has already answered. Its reply
-                ' replaces SyncFailed.
+                ' This prompt runs even when the one above has already answered. Cancel keeps
+                ' that answer.
                 If ww.Range("ErrorXNB").Value > 0 Then
                     ErrMessage = "Correct Errors on STRX ULSX N Worksheet"
                     MsgText = "Error on STRX ULSX N Worksheet"
                     MsgText = MsgText & Chr(13) & "Press OK to Fix Negative Moment Region Design"
                     MsgText = MsgText & Chr(13) & "Press Cancel to Ignore"
                     ErrorReply = MsgBox(MsgText, MsgBoxStyle.OkCancel, "SyreRo")
-                    If ErrorReply = 1 Then SyncFailed = True : ErrMessage = "Correct Errors on STRX ULSX N Worksheet" Else SyncFailed = False
+                    If ErrorReply = 1 Then SyncFailed = True : ErrMessage = "Correct Errors on STRX ULSX N Worksheet"
                 End If
 
                 If SyncFailed = False Then

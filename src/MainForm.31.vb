@@ -129,8 +129,6 @@ Partial Friend Class MainForm
             If errext = MsgBoxResult.Ok Then
                 ST1 = "Correct Errors Reported"
                 newinputerror = True
-            Else
-                newinputerror = False
             End If
         End If
 
@@ -173,6 +171,7 @@ ErrorHandler:
                 End
         End Select
         ws.Protect("SHEET_PASSWORD_PLACEHOLDER")
+        ww.Protect("SHEET_PASSWORD_PLACEHOLDER")
     End Sub
 	
     Private Sub Form1_FormClosing(ByVal eventSender As Object, ByVal eventArgs As FormClosingEventArgs) Handles Me.FormClosing

@@ -11,9 +11,8 @@ Partial Friend Class MainForm
         On Error GoTo ErrorHandler
 
 
-        ' When nothing is loaded, Tab stays 0, so the code below still runs as for tab 0 and the
-        ' early exits are skipped. If xlBook is Nothing, error 91 follows and is reported as a
-        ' missing spreadsheet.
+        ' Nothing is done before the BRIDGframe model is loaded or while loading. If xlBook is
+        ' Nothing, error 91 follows and is reported as a missing spreadsheet.
         If Loading = False And FileStatus = "Loaded" Then
             Tab = Val(CStr(SSTab1.SelectedIndex))
 
@@ -23,6 +22,8 @@ Partial Friend Class MainForm
             '.....Exit subs for unique button clicks
             If ActiveControl = "lbPretensionPath" Or ActiveControl = "lbPretensionFilename" Then Exit Sub
             If ActiveControl = "cmdBrowse" Or ActiveControl = "cmdLoad" Then Exit Sub
+        Else
+            Exit Sub
         End If
 
         ws1 = xlBook.Worksheets("WS1")

@@ -83,6 +83,7 @@ Partial Friend Class MainForm
         If Val(Mid(ImportVersion, 1, 1)) < 1.0 Then
             Mess = "Model is Too Old to Import"
             MsgBox(Mess, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "SyreRo")
+            xlImport.Close(False)
             Me.Enabled = True
             Exit Sub
         End If
@@ -93,7 +94,7 @@ Partial Friend Class MainForm
         pp1 = InStr(ImportVersion, ".")
         pp2 = InStr(pp1 + 1, ImportVersion, ".")
         a1 = Val(Mid(ImportVersion, 1, pp1))
-        a2 = Val(Mid(ImportVersion, pp1 + 1, pp2))
+        a2 = Val(Mid(ImportVersion, pp1 + 1, pp2 - pp1 - 1))
         a3 = Val(Mid(ImportVersion, pp2 + 1, Len(ImportVersion)))
         Dim vint As Integer = (a1 * 10000) + (a2 * 100) + a3
 
@@ -162,7 +163,7 @@ Partial Friend Class MainForm
         wi.Range("Girder").Offset(6, 0).Value = wimp.Range("Girder").Offset(6, 0).Value
         wi.Range("Girder").Offset(7, 0).Value = wimp.Range("Girder").Offset(7, 0).Value
         wi.Range("Girder").Offset(8, 0).Value = wimp.Range("Girder").Offset(8, 0).Value
-        If vint < 3000 Then wi.Range("DeckT").Value = wimp.Range("DeckT").Value
+        If vint < 30000 Then wi.Range("DeckT").Value = wimp.Range("DeckT").Value
         wi.Range("DeckH").Value = wimp.Range("DeckH").Value
 
         wi.Protect(Password:="X1ol0O{Abz2TdQ%72mD")
@@ -252,6 +253,8 @@ Partial Friend Class MainForm
         ws.Range("DistHDP").Offset(1, 0).Value = wsi.Range("DistHDP").Offset(1, 0).Value
         ws.Range("DistHDP").Offset(2, 0).Value = wsi.Range("DistHDP").Offset(2, 0).Value
 
+        ws.Protect(Password:="X1ol0O{Abz2TdQ%72mD")
+
         ' Populate STR BONDED Worksheet
         If vint >= 30002 Then
 
@@ -298,13 +301,15 @@ Partial Friend Class MainForm
         ws.Protect(Password:="X1ol0O{Abz2TdQ%72mD")
 
         ' Populate STR BONDED Worksheet
-        ws = xlBook.Worksheets("STR BONDED")
-        ws.Unprotect(Password:="X1ol0O{Abz2TdQ%72mD")
-        wsi = xlImport.Worksheets("STR BONDED")
+        If vint >= 30002 Then
+            ws = xlBook.Worksheets("STR BONDED")
+            ws.Unprotect(Password:="X1ol0O{Abz2TdQ%72mD")
+            wsi = xlImport.Worksheets("STR BONDED")
 
-        ws.Range("tb2D11").Value = wsi.Range("tb2D11").Value
+            ws.Range("tb2D11").Value = wsi.Range("tb2D11").Value
 
-        ws.Protect(Password:="X1ol0O{Abz2TdQ%72mD")
+            ws.Protect(Password:="X1ol0O{Abz2TdQ%72mD")
+        End If
 
         ' Populate ANCH ZONE Worksheet
         ws = xlBook.Worksheets("ANCH ZONE")
@@ -448,6 +453,7 @@ Partial Friend Class MainForm
 
             ws.Range("tb5D4").Value = wsi.Range("tb5D4").Value
 
+            ws.Protect(Password:="X1ol0O{Abz2TdQ%72mD")
         End If
 
         ' Populate Shear2 Worksheet

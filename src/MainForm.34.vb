@@ -442,6 +442,8 @@ L0:     Dim msg As String
         ww.Unprotect("SHEET_PASSWORD_PLACEHOLDER") ' Release the worksheet protection for WS1.
         wi = xlBook.Worksheets("INFO")
         ws = xlBook.Worksheets("SECT1")
+        ' Only stage 2 with cbI1 ticked hides the geometry group.
+        gbGeometry.Visible = True
         If obStage1.Checked Then
             ' starting design
             ' Change design stage to enable correct UC sheets etc.

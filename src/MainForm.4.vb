@@ -30,6 +30,7 @@ Partial Friend Class MainForm
         Exit Sub
 
         ErrHandler:
+        MsgBox("File Loaded is Not a SyreRo Model", MsgBoxStyle.Information + vbApplicationModal + vbDefaultButton1, "SyreRo")
         Exit Sub
 
     End Sub
@@ -142,8 +143,9 @@ Partial Friend Class MainForm
         If wi.Range("Project").Offset(6, -1).Text <> "SyreRo Version:" Then
             MsgBox("File Loaded is Not a SyreRo Model", MsgBoxStyle.Information + vbApplicationModal + vbDefaultButton1, "SyreRo")
             ' With UserControl off, the Excel instance is not left under the user's control once
-            ' the program releases it.
+            ' the program releases it. An instance started here is quit.
             xlBook.Application.UserControl = False
+            If isOpen = False Then xlBook.Application.Quit()
             Exit Sub
         End If
 
@@ -163,7 +165,7 @@ Partial Friend Class MainForm
             xlBook.Application.Visible = True
             Me.Show()
             xlBook.Application.UserControl = False
-            lbFilename.Text = ""
+            lbPretensionFilename.Text = ""
             mm = "Model is Obsolete - Version " & ModelVersion & " Required"
             mm += vbCr & "Click OK Download"
             mm += vbCr & "or Click Cancel"
@@ -238,7 +240,7 @@ Partial Friend Class MainForm
         MyBytes = e.BytesReceived
 
         Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
-        ProgressBar1.Value = Integer.Parse(Math.Truncate(percentage).ToString())
+        If totalBytes > 0 Then ProgressBar1.Value = Integer.Parse(Math.Truncate(percentage).ToString())
 
     End Sub
 
@@ -249,9 +251,9 @@ Partial Friend Class MainForm
 
         ProgressBar1.Visible = False
         lbProgress.Visible = False
-        ' Completion fires for failed or cancelled downloads too. Any bytes received count as
-        ' success here.
-        If MyBytes > 0 Then
+        ' Completion fires for failed or cancelled downloads too; those are not a success, even
+        ' when some bytes were received.
+        If MyBytes > 0 And e.Error Is Nothing And Not e.Cancelled Then
             cmdUnzip.Visible = True
             MyMsg = "Download Complete"
             MyMsg += vbCr & "Click the Unzip Button"

@@ -123,7 +123,7 @@ Public Module Models
                 Add(define, "LenSpan" & span, {30, 30, 20}(span - 1))
                 Add(define, "GirderCount" & span, 5)
                 Add(define, "ClassCD" & span, 35)
-                If span > 1 Then Add(define, "ClassC" & span, 50)
+                Add(define, "ClassC" & span, {45, 50, 50}(span - 1))
                 Add(define, "CDDen" & span, 24)
                 Add(define, "CGDen" & span, 24.5)
                 Add(define, "Sdepth" & span, 225)
@@ -270,7 +270,7 @@ Public Module Models
             Add(ws1, "GirderLorR", "L")
             Add(ws1, "DeckInfo", 0, 0, 0, 0)
             ' Design location bounds: Stage 2 in the first column, Stage 4 in the second.
-            Put(ws1, "D3", "LStage2", 0, 0.3)
+            Put(ws1, "D3", "LStage2", 0, 0.5)
             Put(ws1, "E3", "", 0.7, 1)
             Put(ws1, "G3", "Factors")
 

@@ -47,6 +47,11 @@ Public Class Application
     Public Function InchesToPoints(Inches As Double) As Double
         Return Inches * 72
     End Function
+
+    ' Quitting closes this instance's workbooks without saving them.
+    Public Sub Quit()
+        Workbooks.CloseAll()
+    End Sub
 End Class
 
 Public Class [Global]
@@ -78,6 +83,14 @@ Public Class Workbooks
             Return book
         End SyncLock
     End Function
+
+    Friend Sub CloseAll()
+        SyncLock OpenBooks
+            For Each book In OpenBooks.Values.Where(Function(b) b.Application Is _application).ToList()
+                OpenBooks.Remove(book.Path)
+            Next
+        End SyncLock
+    End Sub
 
     Friend Shared Sub Forget(book As Workbook)
         SyncLock OpenBooks

@@ -15,9 +15,25 @@ Public Class DesignTests
             Assert.Equal(72.0, CDbl(.tb1D3a.Text), 6)
             Assert.Equal(100.0, CDbl(.xlBook.Worksheets("STR ENDS").Range("AssumeENDS").Value), 0)
             Assert.Equal(12, .SSTab1.SelectedIndex)
+            ' The model's live-load deflection check holds the tab back.
+            .xlBook.Worksheets("WS1").Range("ErrVIBR").Value = 1
+            Ui.Reply("See Error On VIBR Worksheet, Revise Design")
+            Synchronize(.cmdSyncD3)
+            Assert.True(.cmdSyncD3.Enabled)
+            .xlBook.Worksheets("WS1").Range("ErrVIBR").Value = 0
             Synchronize(.cmdSyncD3)
             Assert.InRange(CDbl(.xlBook.Worksheets("ULS P").Range("AssumeULS").Value), 1699.0, 1701.0)
             Assert.Equal(15, .SSTab1.SelectedIndex)
+            ' Ignoring the model's error leaves an input error standing.
+            Dim contact = .tb6D2.Text
+            .tb6D2.Text = "x"
+            .tb6D1.Text = "100"
+            Ui.Reply("Contact Area Between Girder & Deck... Is INVALID")
+            Ui.Reply("Minimum Area Of Shear Friction Reinforcing 500", DialogResult.Cancel)
+            Ui.Reply("Error on SHEAR2 Worksheet", DialogResult.Cancel)
+            Synchronize(.cmdSyncD6)
+            Assert.True(.cmdSyncD6.Enabled)
+            .tb6D2.Text = contact
             ' The smallest shear-friction area that the model accepts is offered.
             Ui.Reply("Minimum Area Of Shear Friction Reinforcing 500")
             Synchronize(.cmdSyncD6)
@@ -28,6 +44,15 @@ Public Class DesignTests
             .obStage2.Checked = True
             Synchronize(.cmdSyncI)
             Assert.Equal(13, .SSTab1.SelectedIndex)
+            ' Top bars need their depth; ignoring the model's error leaves that error standing.
+            .tb4D5.Text = "0"
+            .xlBook.Worksheets("WS1").Range("ErrorX").Value = 1
+            Ui.Reply("Deck Top To Top Rebar Centres (Design 4) Must be > 0")
+            Ui.Reply("Error On STRX P Worksheet (ErrorX)", DialogResult.Cancel)
+            Synchronize(.cmdSyncD5)
+            Assert.True(.cmdSyncD5.Enabled)
+            .tb4D5.Text = "5"
+            .xlBook.Worksheets("WS1").Range("ErrorX").Value = 0
             .tb4D1.Text = "350"
             .tb4D4.Text = "200"
             Ui.Reply("Press OK to Use Calculated Minimum (300)")
@@ -95,6 +120,13 @@ Public Class DesignTests
             Synchronize(.cmdSyncP3)
             Synchronize(.cmdSyncD1)
             Synchronize(.cmdSyncD2)
+            ' A blank maximum lets the jacking force rise no further.
+            Dim maximum = .tb3D4b.Text
+            .tb3D4b.Text = ""
+            Ui.Reply("See Error On Worksheet STR ENDS (2), Revise Design")
+            Synchronize(.cmdSyncD3)
+            Assert.True(.cmdSyncD3.Enabled)
+            .tb3D4b.Text = maximum
             Synchronize(.cmdSyncD3)
             Assert.Equal(72.0, CDbl(.tb3D4a.Text), 6)
             Assert.Equal(100.0, CDbl(.xlBook.Worksheets("STR BONDED3 (2)").Range("STRBONDED_3").Value), 0)

@@ -44,8 +44,9 @@ Public Class FileTabTests
             book.AddWorksheet("Sheet1")
             book.SaveAs(InWork("Other.xlsm"))
         End Using
-        Ui.Reply("Error Number - LoadData() 91")
+        Ui.Reply("File Loaded is NOT a BRIDGframe File")
         LoadBRIDGframe("Other.xlsm")
+        Assert.True(Ui.Main.Enabled)
     End Sub
 
     ' The shown folder, here the one the model was opened from, is kept as the default and asks

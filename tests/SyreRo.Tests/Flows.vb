@@ -8,12 +8,9 @@ Friend Module Flows
     End Function
 
     ''' <summary>
-    ''' Loads a BRIDGframe model with its Load button; the first run asks for the folder. The tab
-    ''' control, which has the focus at start, loses it to the dialog, and its LostFocus handler
-    ''' reports that no SyreRo model is loaded yet.
+    ''' Loads a BRIDGframe model with its Load button; the first run asks for the folder.
     ''' </summary>
     Sub LoadBRIDGframe(Optional file As String = BRIDGframeFile, Optional firstRun As Boolean = True)
-        Ui.Reply("SyreRo Model Speadsheet NOT Found (Case 91)")
         If firstRun Then Ui.ChooseFolder("Select Folder where BRIDGframe", Child.Work)
         Ui.ChooseFile("Open BRIDGframe Excel Model", InWork(file))
         Ui.Click(Ui.Main.cmdLoad)

@@ -27,6 +27,18 @@ Public Class ImportTests
             Assert.Equal("4", .tb2D1.Text)
             Assert.True(.Enabled)
         End With
+        ' Before 3.0.2 a model had no STR BONDED sheet, and before 3.0.0 its deck thickness was
+        ' an input.
+        Using book As New XLWorkbook(InWork(SyreRoFile(OlderVersion)))
+            book.Worksheet("INFO").Cell("B9").Value = "2.9.1"
+            book.Worksheet("STR BONDED").Delete()
+            book.Range("DeckT").FirstCell().Value = 200
+            book.SaveAs(InWork("Version 2.xlsx"))
+        End Using
+        Ui.Reply("Demo Mode, Design Restricted to 1 Location")
+        Ui.Reply("File Imported - All Tabs Must be Synchronized to Finalize")
+        ImportModel("Version 2.xlsx")
+        Assert.Equal(200.0, Ui.Main.xlBook.Worksheets("SECT1").Range("DeckT").Value)
     End Sub
 
     <Fact>

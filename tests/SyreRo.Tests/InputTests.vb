@@ -31,6 +31,8 @@ Public Class InputTests
             Assert.Equal("1+0.450", .xlBook.Worksheets("INFO").Range("DLforLoads").Value)
             Assert.True(.CheckValid)
             Assert.Equal(0.425, .xlBook.Worksheets("WS1").Range("Factors").Value)
+            ' The girder concrete of span 1, as of every span, comes from the BRIDGframe model.
+            Assert.Equal(45.0, .xlBook.Worksheets("INFO").Range("Materials").Offset(8, 0).Value)
             ' Without temporary prestressing the transfer-stage sheets are hidden and cannot be printed.
             Assert.Equal(Microsoft.Office.Interop.Excel.XlSheetVisibility.xlSheetVeryHidden, .xlBook.Worksheets("STR ENDS (2)").Visible)
             Assert.False(.cbStrEnds2.Enabled)
@@ -91,6 +93,20 @@ Public Class InputTests
             ' The forces are those at 0.5 too, not at the 0.7 that was typed.
             Assert.Equal(0.5, CDbl(.xlBook.Worksheets("WS1").Range("Location").Value))
             Assert.Equal(Format(BRIDGframeForce("LIVE", "MaxLSuper", 5, 2, 0), "####0.0"), .tb3L11.Text)
+            ' Stage 2 designs within the model's Stage 2 bounds; an Other Location must be a number.
+            SyreRo.Valid = "Y"
+            .xlBook.Worksheets("WS1").Range("Stage1").Value = "1"
+            .SSTab1.SelectedTab = .InputTab
+            .obStage2.Checked = True
+            .tbDesignLocation.Text = "0.6"
+            Ui.Reply("Design Location must be between 0.000 and 0.500")
+            Synchronize(.cmdSyncI)
+            .tbDesignLocation.Text = "0.2"
+            .obLocation2.Checked = True
+            .tbOtherLocation.Text = "x"
+            Ui.Reply("Other Location must be between 0.0 and 1.0")
+            Ui.Click(.cmdSyncI)
+            Assert.True(.cmdSyncI.Enabled)
         End With
     End Sub
 
@@ -157,6 +173,21 @@ Public Class InputTests
             Assert.False(.cbI1.Visible)
             Assert.True(.cmdSyncD2.Enabled)
             Assert.False(.cmdSyncD5.Enabled)
+            ' Stage 2 with moment connections at the girder end leaves out the geometry, which
+            ' stage 1 needs again.
+            .obStage2.Checked = True
+            .cbI1.Checked = True
+            .tbDesignLocation.Text = "0"
+            Synchronize(.cmdSyncI)
+            .SSTab1.SelectedTab = .InputTab
+            Assert.False(.gbGeometry.Visible)
+            .obStage1.Checked = True
+            .tbDesignLocation.Text = "0.5"
+            Ui.OpenTab(.InputTab)
+            .tbDesignLocation.Focus()
+            Ui.Click(.cmdSyncI)
+            .SSTab1.SelectedTab = .InputTab
+            Assert.True(.gbGeometry.Visible)
         End With
     End Sub
 

@@ -6,7 +6,6 @@ Public Class SyreRoModelTests
     Public Sub SyreRoModelIsRefusedBeforeBRIDGframeModel()
         If Child.Run(Me) Then Return
         Ui.Reply("BRIDGframe Model Must Be Loaded")
-        Ui.Reply("SyreRo Model Speadsheet NOT Found (Case 91)")
         Ui.Click(Ui.Main.cmdLoadPretension)
         Assert.Equal("Not Loaded", Ui.Main.lbPretensionFilename.Text)
     End Sub
@@ -66,6 +65,13 @@ Public Class SyreRoModelTests
         Ui.Reply("File Loaded is Not a SyreRo Model")
         LoadSyreRo("Other.xlsx", loads:=False)
         Assert.Equal("", Ui.Main.tbGeo1.Text)
+        ' Nor is a workbook without the INFO sheet.
+        Using book As New XLWorkbook()
+            book.AddWorksheet("Sheet1")
+            book.SaveAs(InWork("Plain.xlsx"))
+        End Using
+        Ui.Reply("File Loaded is Not a SyreRo Model")
+        LoadSyreRo("Plain.xlsx", firstRun:=False, loads:=False)
     End Sub
 
     <Fact>

@@ -21,6 +21,14 @@ Public Class VendorSiteTests
         Assert.False(Ui.Main.ProgressBar1.Visible)
         Assert.Equal(100, Ui.Main.ProgressBar1.Value)
         Assert.True(File.Exists(InWork(Zip)))
+        ' A later download that fails is not reported as complete.
+        SyreRo.My.MySettings.Default("DownloadAddress") = "http://127.0.0.1:1/"
+        Ui.Reply("Model is Obsolete - Version " & CurrentVersion & " Required")
+        Ui.Reply("Click OK to Delete Existing Copy of " & Zip)
+        Ui.Reply("File NOT Downloaded")
+        Ui.ChooseFile("Open SyreRo Excel Model", InWork(SyreRoFile(OlderVersion)))
+        Ui.Click(Ui.Main.cmdLoadPretension)
+        Ui.Until(Function() Not Ui.Main.ProgressBar1.Visible, "the failed download")
     End Sub
 
     <Fact>

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports Microsoft.Office.Interop
-
 Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports Ionic
-Imports VB = Microsoft.VisualBasic
 Imports Excel = Microsoft.Office.Interop.Excel
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form

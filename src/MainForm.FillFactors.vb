@@ -1,7 +1,4 @@
-Imports Microsoft.Office.Core
 Imports Microsoft.Office.Interop
-Imports Microsoft.Office.Interop.Excel
-
 
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form

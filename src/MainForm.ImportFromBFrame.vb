@@ -1,6 +1,4 @@
-Imports Ionic.Zip
 Imports Microsoft.Office.Interop
-Imports System.Runtime.InteropServices
 
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form

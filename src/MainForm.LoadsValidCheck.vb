@@ -1,7 +1,3 @@
-Imports Microsoft.Office.Interop
-Imports Microsoft.Office.Interop.Excel
-Imports System.IO.Path
-Imports Microsoft.Win32
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
 

@@ -2,10 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports System.Drawing.Printing
-Imports System.IO
 Imports Microsoft.Office.Interop
-Imports System.Management
-Imports System.Environment
 
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,3 @@
-Imports Microsoft.Office.Interop.Excel
-
 Partial Class MainForm
 	Inherits System.Windows.Forms.Form
 

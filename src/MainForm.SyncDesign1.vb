@@ -1,11 +1,3 @@
-Imports System.IO.Path
-Imports System.Runtime.InteropServices
-Imports System.Xml.XPath
-Imports System.Math
-Imports Microsoft.office.interop
-Imports Microsoft.Office.Interop.Excel
-Imports System.Management
-
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
 

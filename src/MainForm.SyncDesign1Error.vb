@@ -1,5 +1,3 @@
-Imports Ionic.Zip
-Imports System.Security
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
 

@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 Imports System.Math
-Imports Microsoft.Office.Interop
 Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
 	

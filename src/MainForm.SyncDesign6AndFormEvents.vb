@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports Microsoft.Office.Interop
 Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
 

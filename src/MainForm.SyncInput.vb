@@ -1,9 +1,3 @@
-Imports Microsoft.Office.Interop
-Imports System.Drawing.Printing
-Imports System.Management
-Imports Ionic.Zip
-
-
 Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,3 @@
-Imports Excel = Microsoft.Office.Interop.Excel
-
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
 

@@ -1,8 +1,3 @@
-Imports VB = Microsoft.VisualBasic
-Imports Microsoft.Office.Interop
-Imports Microsoft.Office.Interop.Excel
-Imports Ionic.Zip
-
 Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
 	

@@ -1,12 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports Microsoft.Office.Core
-Imports Microsoft.Office.Interop
-Imports System.String
-Imports System.Math
-Imports System.ComponentModel
-
 Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
 

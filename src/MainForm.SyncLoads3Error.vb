@@ -1,5 +1,3 @@
-Imports Ionic.Zip
-
 Partial Class MainForm
     Inherits Form
 

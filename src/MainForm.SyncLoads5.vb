@@ -1,6 +1,3 @@
-Imports Microsoft.Office.Interop
-Imports System.ComponentModel
-
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
 

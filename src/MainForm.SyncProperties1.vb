@@ -1,7 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports Microsoft.Office.Interop
-Imports Microsoft.Office.Interop.Excel
 
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form

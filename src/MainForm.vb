@@ -1,13 +1,5 @@
 Option Explicit On
 
-Imports System.Resources.ResourceManager
-Imports System.Drawing.Imaging
-Imports Plotter
-Imports Plotter.Entity
-Imports Microsoft.Office.Interop
-Imports System.Math
-Imports System.ComponentModel
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MainForm
     Inherits System.Windows.Forms.Form

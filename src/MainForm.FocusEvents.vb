@@ -121,7 +121,7 @@ ErrorHandler:
         End If
     End Sub
 
-    Private Sub Form1_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged
+    Private Sub MainForm_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged
         MainLocation = Me.DesktopLocation
     End Sub
 End Class

@@ -58,11 +58,11 @@ exit_do:
         ' outside the Int16 range goes to the error handler.
         mySPAN1 = ww.Range("Span").Value
 
-        Dim int1 = CStr(mySPAN1)
+        Dim SpanText = CStr(mySPAN1)
 
         ' The lookup uses the string form of the span. If the span is not in the list, the first
         ' item is used. An empty list raises an error, which goes to the handler.
-        If coSpan.Items.Contains(int1) Then
+        If coSpan.Items.Contains(SpanText) Then
             coSpan.Text = mySPAN1
         Else
             coSpan.Text = coSpan.Items.Item(0)

@@ -35,7 +35,7 @@ Partial Friend Class MainForm
                            ByRef TitleRows As String, ByRef TitleCols As String,
                            ByRef Sheet As String)
 
-        On Error GoTo Err_Renamed
+        On Error GoTo ErrHandler
 
         ' The print goes through the window's selected sheets, so Sheet must already be the active
         ' sheet. PrintSheet activates it before calling here.
@@ -52,7 +52,7 @@ Partial Friend Class MainForm
         Dim TitleCol As Short = ws.Range(Start).Column
         ' A zero BodyHeight or TitleWidth, or a TitleHeight larger than the rows above Start,
         ' gives a row or column index of 0. Excel rejects that index, and the error ends up in
-        ' Err_Renamed below.
+        ' ErrHandler below.
         Dim TopLeftCorner As Excel.Range = CType(ws.Cells(MyRow - TitleHeight, TitleCol), Excel.Range)
         Dim BottomRightCorner As Excel.Range = ws.Cells(MyRow + BodyHeight - 1, TitleCol + TitleWidth - 1)
         Dim range As Excel.Range = ws.Range(TopLeftCorner, BottomRightCorner)
@@ -121,7 +121,7 @@ Partial Friend Class MainForm
         ws.Range("A1").Select()
         Exit Sub
 
-Err_Renamed:
+ErrHandler:
         Dim Err_Number As Integer
         Err_Number = Err.Number
         MsgBox("Error Number " & CStr(Err.Number) & " " & Err.Description, MsgBoxStyle.Exclamation, "SyreRo")
@@ -159,7 +159,7 @@ Err_Renamed:
         Dim PStatus As Short = 0
         Dim Project As String = ""
         Dim MyProject As String = ""
-        On Error GoTo Err_Renamed
+        On Error GoTo ErrHandler
 
         Cursor.Current = Cursors.WaitCursor
         wi = xlBook.Worksheets("INFO")
@@ -248,7 +248,7 @@ Err_Renamed:
 ' This handler only receives errors that PrintTable does not trap, such as a missing sheet or a
 ' bad P1 or P2 value. When one arrives, the remaining sheets are skipped and the boxes keep their
 ' ticks.
-Err_Renamed:
+ErrHandler:
         Me.Show()
         Cursor.Current = Cursors.Default
         Dim Err_Number As Integer

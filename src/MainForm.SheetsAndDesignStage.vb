@@ -7,7 +7,7 @@ Partial Class MainForm
     ''' <summary>
     ''' Wired to cmdTutorial.Click. Opens the page in the default browser.
     ''' </summary>
-    Private Sub cmdOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTutorial.Click
+    Private Sub cmdTutorial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTutorial.Click
 
         System.Diagnostics.Process.Start("http://www.vendor.example/SyreRo.htm")
 

@@ -53,30 +53,30 @@ L0:
 		' at the end.
 		ws.Unprotect("X1ol0O{Abz2TdQ%72mD")
 		wd = xlFrame.Worksheets("Define")
-		Dim ABC As Single
-		Dim DEF As Single
+		Dim NmbrSpans As Single
+		Dim MySpan As Single
         On Error GoTo -1
-		ABC = wd.Range("NmbrSpans").Value
-		DEF = Val(coSpan.Text)
+		NmbrSpans = wd.Range("NmbrSpans").Value
+		MySpan = Val(coSpan.Text)
 		' LeftInt is 1 only when the checked flag is 0. Span 1 reads AbutNonLeft, span 2 reads
 		' PierNonLeft, span 3 reads PierNonRight only with exactly three spans. Any other span
 		' gets 0.
-		If DEF = 1 And wimp.Range("AbutNonLeft").Value = 0 Then
+		If MySpan = 1 And wimp.Range("AbutNonLeft").Value = 0 Then
 			ws.Range("LeftInt").Value = 1
-		ElseIf ABC > 1 And DEF = 2 And wimp.Range("PierNonLeft").Value = 0 Then
+		ElseIf NmbrSpans > 1 And MySpan = 2 And wimp.Range("PierNonLeft").Value = 0 Then
 			ws.Range("LeftInt").Value = 1
-		ElseIf ABC = 3 And DEF = 3 And wimp.Range("PierNonRight").Value = 0 Then
+		ElseIf NmbrSpans = 3 And MySpan = 3 And wimp.Range("PierNonRight").Value = 0 Then
 			ws.Range("LeftInt").Value = 1
 		Else
 			ws.Range("LeftInt").Value = 0
 		End If
         ' Span 1 of several reads PierNonLeft. The last span, including a single span, reads
         ' AbutNonRight. Span 2 of three reads PierNonRight.
-        If ABC > 1 And DEF = 1 And wimp.Range("PierNonLeft").Value = 0 Then
+        If NmbrSpans > 1 And MySpan = 1 And wimp.Range("PierNonLeft").Value = 0 Then
             ws.Range("RightInt").Value = 1
-        ElseIf ABC = DEF And wimp.Range("AbutNonRight").Value = 0 Then
+        ElseIf NmbrSpans = MySpan And wimp.Range("AbutNonRight").Value = 0 Then
             ws.Range("RightInt").Value = 1
-        ElseIf ABC = 3 And DEF = 2 And wimp.Range("PierNonRight").Value = 0 Then
+        ElseIf NmbrSpans = 3 And MySpan = 2 And wimp.Range("PierNonRight").Value = 0 Then
             ws.Range("RightInt").Value = 1
         Else
             ws.Range("RightInt").Value = 0

@@ -8,7 +8,7 @@ Partial Friend Class MainForm
 
         Dim ErrMsg, MsgText As String
         Dim DesignError As Boolean
-        Dim Value1, TestForIter, globeVar As Short
+        Dim Value1, TestForIter, StepCount As Short
         Dim Increment As Single
         Dim TransRelOK As Boolean
         Dim footer As String
@@ -142,7 +142,7 @@ Partial Friend Class MainForm
         ' MsgBox returns 1 for OK and 2 for Cancel. The default of 2 skips the step-by-step
         ' display unless developer mode answers OK.
         TestForIter = 2
-        globeVar = 0
+        StepCount = 0
         ErrMsg = "Unable To Converge - Correct Errors Reported"
         If RegStatus = "Developer" Then
             TestForIter = MsgBox("Hey Sam - Press OK To Step Through ULS P Converge Iterations", MsgBoxStyle.OkCancel, "SyreRo")
@@ -164,7 +164,7 @@ Partial Friend Class MainForm
                 If Math.Abs(Increment) < 1 And Value1 = 0 Then Exit Do
                 ' After 50 steps the user decides. OK (1) marks the design as failed and Cancel
                 ' (2) ignores it. Either way the search stops.
-                If globeVar = 50 Then
+                If StepCount = 50 Then
                     MsgText = "Error On ULS P Worksheet"
                     MsgText = MsgText + Chr(13) + "Press OK To Fix Design, Press Cancel To Ignore"
                     TestForIter = MsgBox(MsgText, MsgBoxStyle.OkCancel, "SyreRo")
@@ -183,7 +183,7 @@ Partial Friend Class MainForm
                     Direction = -1
                     Iterations = Iterations / 10
                 End If
-                globeVar = globeVar + 1
+                StepCount = StepCount + 1
                 If TestForIter = 1 Then
                     Value1 = MsgBox("Delta = " & Increment & " , Press OK To Continue", MsgBoxStyle.OkCancel, "SyreRo")
                     ' Cancel while stepping leaves the sub without marking an error or changing

@@ -173,7 +173,7 @@ ErrorHandler:
         ww.Protect("SHEET_PASSWORD_PLACEHOLDER")
     End Sub
 	
-    Private Sub Form1_FormClosing(ByVal eventSender As Object, ByVal eventArgs As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub MainForm_FormClosing(ByVal eventSender As Object, ByVal eventArgs As FormClosingEventArgs) Handles Me.FormClosing
         Loading = True
 
         Try
@@ -185,7 +185,7 @@ ErrorHandler:
         Me.Dispose()
         End
     End Sub
-    Private Sub Form1_Load(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles MyBase.Load
         ' Access Level
         Dim ST1 As String
 

@@ -1,7 +1,7 @@
 Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Function SynchL1Error(ByVal EM As String) As Boolean
+    Function SyncL1Error(ByVal EM As String) As Boolean
         ' Modal box, so SyncError updates only after it closes.
         MsgBox(EM, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "SyreRo")
         ' Always True.

@@ -10,7 +10,7 @@ Partial Friend Class MainForm
     ''' </summary>
     Private Sub cmdSyncL3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSyncL3.Click
         Dim ErrDesc As String = ""
-        Dim Err_Renamed As Boolean
+        Dim ErrFlag As Boolean
 ' The handler covers the Excel calls as well as the input checks, so a missing workbook lands in
 ' the same place.
 On Error GoTo ProcedureError
@@ -32,13 +32,13 @@ On Error GoTo ProcedureError
             ' A blank box also fails this check, because IsNumeric returns False for an empty
             ' string. The cell below is written whether or not the check passed; the check only
             ' records the error.
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("MaxMtruck").Value = tb3L11.Text
 
         If Not IsNumeric(tb3L12.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ' Offset(1, 0) moves one row down in the same column. If MaxMtruck is C10, Offsets 1 to 3
@@ -46,194 +46,194 @@ On Error GoTo ProcedureError
         ws.Range("MaxMtruck").Offset(1, 0).Value = tb3L12.Text
 
         If Not IsNumeric(tb3L13.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("MaxMtruck").Offset(2, 0).Value = tb3L13.Text
 
         If Not IsNumeric(tb3L14.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("MaxMtruck").Offset(3, 0).Value = tb3L14.Text
 
 
         If Not IsNumeric(tb3L21.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("MaxMtruck2").Value = tb3L21.Text
 
         If Not IsNumeric(tb3L22.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("MaxMtruck2").Offset(1, 0).Value = tb3L22.Text
 
         If Not IsNumeric(tb3L23.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("MaxMtruck2").Offset(2, 0).Value = tb3L23.Text
 
         If Not IsNumeric(tb3L24.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("MaxMtruck2").Offset(3, 0).Value = tb3L24.Text
 
         If Not IsNumeric(tb3L31.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("BPos").Value = tb3L31.Text
 
         If Not IsNumeric(tb3L32.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("BPos").Offset(1, 0).Value = tb3L32.Text
 
         If Not IsNumeric(tb3L33.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("BPos").Offset(2, 0).Value = tb3L33.Text
         'MINUS MOMENT
         If Not IsNumeric(tb3L41.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedPM").Value = tb3L41.Text
 
         If Not IsNumeric(tb3L42.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedPM").Offset(1, 0).Value = tb3L42.Text
 
         If Not IsNumeric(tb3L43.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedPM").Offset(2, 0).Value = tb3L43.Text
 
         If Not IsNumeric(tb3L44.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedPM").Offset(3, 0).Value = tb3L44.Text
         'MOMENT
         If Not IsNumeric(tb3L51.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("LLnegM").Value = tb3L51.Text
 
         If Not IsNumeric(tb3L52.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("LLnegM").Offset(1, 0).Value = tb3L52.Text
 
         If Not IsNumeric(tb3L53.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("LLnegM").Offset(2, 0).Value = tb3L53.Text
 
         If Not IsNumeric(tb3L54.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("LLnegM").Offset(3, 0).Value = tb3L54.Text
 
         If Not IsNumeric(tb3L61.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("MaxMtruck3").Value = tb3L61.Text
 
         If Not IsNumeric(tb3L62.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("MaxMtruck3").Offset(1, 0).Value = tb3L62.Text
 
         If Not IsNumeric(tb3L63.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("MaxMtruck3").Offset(2, 0).Value = tb3L63.Text
 
         If Not IsNumeric(tb3L64.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("MaxMtruck3").Offset(3, 0).Value = tb3L64.Text
 
         If Not IsNumeric(tb3L71.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("BNeg").Value = tb3L71.Text
 
         If Not IsNumeric(tb3L72.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("BNeg").Offset(1, 0).Value = tb3L72.Text
 
         If Not IsNumeric(tb3L73.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("BNeg").Offset(2, 0).Value = tb3L73.Text
         'MINUS MOMENT
         If Not IsNumeric(tb3L81.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedNM").Value = tb3L81.Text
 
         If Not IsNumeric(tb3L82.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedNM").Offset(1, 0).Value = tb3L82.Text
 
         If Not IsNumeric(tb3L83.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedNM").Offset(2, 0).Value = tb3L83.Text
 
         If Not IsNumeric(tb3L84.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedNM").Offset(3, 0).Value = tb3L84.Text
         'SHEAR
         If Not IsNumeric(tb3L91.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("ShearULS").Value = tb3L91.Text
 
         If Not IsNumeric(tb3L92.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("ShearULS").Offset(1, 0).Value = tb3L92.Text
 
         If Not IsNumeric(tb3L93.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("ShearULS").Offset(2, 0).Value = tb3L93.Text
 
         If Not IsNumeric(tb3L94.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ' These boxes do not continue ShearULS at Offset(3, 0). Each group of six shear boxes is
@@ -241,126 +241,126 @@ On Error GoTo ProcedureError
         ws.Range("LLnegS").Value = tb3L94.Text
 
         If Not IsNumeric(tb3L95.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("LLnegS").Offset(1, 0).Value = tb3L95.Text
 
         If Not IsNumeric(tb3L96.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("LLnegS").Offset(2, 0).Value = tb3L96.Text
 
         If Not IsNumeric(tb3L101.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("ShearFLS").Value = tb3L101.Text
 
         If Not IsNumeric(tb3L102.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("ShearFLS").Offset(1, 0).Value = tb3L102.Text
 
         If Not IsNumeric(tb3L103.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("ShearFLS").Offset(2, 0).Value = tb3L103.Text
 
         If Not IsNumeric(tb3L104.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("LLnegS2").Value = tb3L104.Text
 
         If Not IsNumeric(tb3L105.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("LLnegS2").Offset(1, 0).Value = tb3L105.Text
 
         If Not IsNumeric(tb3L106.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("LLnegS2").Offset(2, 0).Value = tb3L106.Text
 
         If Not IsNumeric(tb3L111.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("BrakPS").Value = tb3L111.Text
 
         If Not IsNumeric(tb3L112.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("BrakPS").Offset(1, 0).Value = tb3L112.Text
 
         If Not IsNumeric(tb3L113.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("BrakPS").Offset(2, 0).Value = tb3L113.Text
 
         If Not IsNumeric(tb3L114.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("BrakNS").Value = tb3L114.Text
 
         If Not IsNumeric(tb3L115.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("BrakNS").Offset(1, 0).Value = tb3L115.Text
 
         If Not IsNumeric(tb3L116.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("BrakNS").Offset(2, 0).Value = tb3L116.Text
 
         If Not IsNumeric(tb3L121.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedPS").Value = tb3L121.Text
 
         If Not IsNumeric(tb3L122.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedPS").Offset(1, 0).Value = tb3L122.Text
 
         If Not IsNumeric(tb3L123.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedPS").Offset(2, 0).Value = tb3L123.Text
 
         If Not IsNumeric(tb3L124.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedNS").Value = tb3L124.Text
 
         If Not IsNumeric(tb3L125.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedNS").Offset(1, 0).Value = tb3L125.Text
 
         If Not IsNumeric(tb3L126.Text) Then
-            Err_Renamed = SyncL3Error(ErrDesc)
+            ErrFlag = SyncL3Error(ErrDesc)
         End If
 
         ws.Range("PedNS").Offset(2, 0).Value = tb3L126.Text
 
-        If Err_Renamed Then
+        If ErrFlag Then
             lbL3Status.Text = SyncError
         Else
             ' The sync button is disabled and the status is cleared only on this path. On failure

@@ -43,7 +43,7 @@ Partial Friend Class MainForm
                     Dim Msg As String = "Error On " & MyWorksheet & " Worksheet"
                     Msg = Msg & vbCr & "Press OK To Fix Design, Press Cancel To Ignore"
                     ' OK returns 1.
-                    Dim i As Short = CShort(MsgBox(Msg, MsgBoxStyle.OkCancel, "SyreRo"))
+                    Dim i As Short = MsgBox(Msg, MsgBoxStyle.OkCancel, "SyreRo")
                     If i = 1 Then
                         EM = "See Error On " & MyWorksheet & " Worksheet, Revise Design"
                         MsgBox(EM, MsgBoxStyle.Information, "SyreRo")

@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports Excel = Microsoft.Office.Interop.Excel
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
 
@@ -18,7 +17,7 @@ Partial Friend Class MainForm
         Dim Iterations As Short
 
         On Error GoTo L2
-        ws = CType(xlBook.Worksheets(MyWorksheet), Excel.Worksheet)
+        ws = xlBook.Worksheets(MyWorksheet)
         ' The Assume cell on ws is written below, so ws must be unprotected; every exit path
         ' protects it again.
         ws.Unprotect("<SHEET_PASSWORD>")
@@ -27,9 +26,9 @@ Partial Friend Class MainForm
         Iterations = 0
         Do
             ' Check and flag cells are read from ww, which must already be set.
-            Tol = CType(System.Math.Abs(ww.Range(Check).Value - ws.Range(Assume).Value), Single)
-            D2Error = CType(ww.Range(Err).Value, Short)
-            D3Error = CType(ww.Range(ErrB).Value, Short)
+            Tol = System.Math.Abs(ww.Range(Check).Value - ws.Range(Assume).Value)
+            D2Error = ww.Range(Err).Value
+            D3Error = ww.Range(ErrB).Value
             ' Converged only when assumed and computed differ by under 0.1 and both flag cells
             ' read 0.
             If Tol < 0.1 And D2Error = 0 And D3Error = 0 Then
@@ -61,9 +60,9 @@ L2:
         Dim EM As String
 
         On Error GoTo L0
-        ws = CType(xlBook.Worksheets(MyWorksheet), Excel.Worksheet)
-        D2Error = CType(ww.Range(Err).Value, Short)
-        D3Error = CType(ww.Range(ErrB).Value, Short)
+        ws = xlBook.Worksheets(MyWorksheet)
+        D2Error = ww.Range(Err).Value
+        D3Error = ww.Range(ErrB).Value
 
         ' Only a flag value of exactly 1 reports an error; other nonzero values return False.
         If D2Error = 1 Or D3Error = 1 Then

@@ -12,7 +12,7 @@ Partial Friend Class MainForm
     ''' </summary>
     Private Sub FillFactors()
 
-        ws = DirectCast(xlBook.Worksheets("WS1"), Excel.Worksheet)
+        ws = xlBook.Worksheets("WS1")
         ' WS1 is protected, so it must be unlocked before any write and locked again at the end.
         ws.Unprotect("SHEET_PASSWORD")
 
@@ -22,9 +22,8 @@ Partial Friend Class MainForm
         Dim Span As Short
         Dim Start As Short
         Dim Goal As Short
-        Dim factor As Double
 
-        xlSheet = DirectCast(xlFrame.Worksheets("FRACTIONS2"), Excel.Worksheet)
+        xlSheet = xlFrame.Worksheets("FRACTIONS2")
 
         Span = ws.Range("Span").Value
         ' Each span takes three rows in the FRACTIONS2 tables. For example, Span 2 gives Start 3.

@@ -14,7 +14,7 @@ Partial Friend Class MainForm
         ' Nothing is done before the BRIDGframe model is loaded or while loading. If xlBook is
         ' Nothing, error 91 follows and is reported as a missing spreadsheet.
         If Loading = False And FileStatus = "Loaded" Then
-            Tab = Val(CStr(SSTab1.SelectedIndex))
+            Tab = SSTab1.SelectedIndex
 
             ActiveControl = Me.ActiveControl.Name
 

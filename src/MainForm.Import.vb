@@ -45,7 +45,6 @@ Partial Friend Class MainForm
         ' backslashes sit at 3 and 5, so sfp ends at 6, where "b.xlsx" starts.
         Dim stp As Short
         Dim sfp As Short = 1
-        Dim slp As Short = Len(MyImport)
         Do
             stp = InStr(sfp, MyImport, "\")
             If stp = 0 Then Exit Do

@@ -40,11 +40,8 @@ FileExit:
 	End Sub
 
 	Private Sub LoadFile()
-		Dim SlashLast, SlashNext, StartPoint, Length, SpaceLast As Short
-		Dim FileName As String
-		Dim LoadProject As Boolean
+		Dim SlashLast, SlashNext, Length As Short
 		Dim ErrStr, Message As String
-		LoadProject = False
 		On Error GoTo FileExit
 		If RealSerial = "ACE4_2E81_7027_EBB7." Or RealSerial = "170668801124" Then
 			FilePath = "C:\Users\Default\Documents\BRIDGframe\ "

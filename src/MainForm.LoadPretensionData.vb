@@ -3,9 +3,7 @@ Partial Class MainForm
 
     Private Sub LoadPretensionData()
         Dim answer As String
-        Dim whatRan As String = ""
 
-        Dim e As System.EventArgs = Nothing
 
         ' Any failure from here on jumps to whats_wrong. Boxes already filled keep their new
         ' values, and the rest keep whatever they held before.
@@ -71,10 +69,6 @@ exit_do:
         ' Called directly, so the span-dependent setup runs whether or not setting Text raised the
         ' event.
         coSpan_SelectedIndexChanged(coSpan, New System.EventArgs)
-
-        Dim incr As Single
-
-        incr = 1 / DivSuper
 
         ' Only Valid "Y" or "R" restores the saved design location. Any other value fixes it at
         ' 0.5.
@@ -584,8 +578,6 @@ whats_wrong:
 
         MyBase.Show()
 
-        Dim answer1 As Integer
-        answer1 = Err.Number
 
         ' In the "Developer" branch, the stack trace is shown and the form stays usable.
         If RegStatus = "Developer" Then

@@ -44,7 +44,6 @@ Partial Friend Class MainForm
         Dim mm As String
         Dim rl As String
         Dim ans As String
-        Dim preserve As Boolean = False
 
         If RealSerial = "ACE4_2E81_7027_EBB7." Or RealSerial = "170668801124" Then
             PretensionPath = "C:\Users\Default\Documents\BRIDGframe\ "
@@ -270,10 +269,7 @@ Partial Friend Class MainForm
 
         On Error GoTo ErrHandler
 
-        Dim MySpan As Short
         Dim NmbrSpans As Short
-        Dim SpanLengths As Single
-        Dim SLDeck As Single
         Dim mm As String
 
         FileStatus = "Loaded"
@@ -288,8 +284,6 @@ Partial Friend Class MainForm
         tbProject5.Text = wd.Range("PDate").Value
 
         DivSuper = wd.Range("DivSuper").Value
-        ' For example, a DivSuper of 4 gives 0.25.
-        SpanLengths = 1 / DivSuper
         NmbrSpans = wd.Range("NmbrSpans").Value
 
         ws = xlFrame.Worksheets("ws")
@@ -345,8 +339,6 @@ Partial Friend Class MainForm
         ErrHandler:
         Windows.Forms.Cursor.Current = Windows.Forms.Cursors.Default
         Me.Show()
-        Dim MyErr As Integer
-        MyErr = Err.Number
         MsgBox("Error Number - LoadData() " & Err.Number & " " & Err.Description, vbExclamation + vbApplicationModal + vbDefaultButton1, "BRIDGsteel")
 
     End Sub

@@ -127,7 +127,7 @@ Partial Friend Class MainForm
             End If
             ' On tab 1 the user is only warned. On other tabs they choose between returning to
             ' input and suppressing validation.
-            Dim CheckTab As Short = Val(CStr(SSTab1.SelectedIndex))
+            Dim CheckTab As Short = SSTab1.SelectedIndex
             If CheckTab = 1 Then
                 msg += ControlChars.Cr + ControlChars.Cr + "Forces used for Design are NOT correct"
                 MsgBox(msg, vbInformation, "SyreRo")
@@ -136,7 +136,7 @@ Partial Friend Class MainForm
                 msg += ControlChars.Cr + ControlChars.Cr + "Click OK to Return to Input tab (Synchronize Input to update data)"
                 msg += ControlChars.Cr + "Click Cancel to turn off Forces Validation for now"
                 Dim replyValid As Short
-                replyValid = CShort(MsgBox(msg, vbOKCancel, "SyreRo"))
+                replyValid = MsgBox(msg, vbOKCancel, "SyreRo")
                 ' 1 is MsgBoxResult.OK. Cancel, or closing the box, sets ValidIgnore instead.
                 If replyValid = 1 Then
                     BackTo1 = True

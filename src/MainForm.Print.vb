@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Drawing.Printing
 Imports Microsoft.Office.Interop
 
 Partial Friend Class MainForm
@@ -39,7 +38,7 @@ Partial Friend Class MainForm
 
         ' The print goes through the window's selected sheets, so Sheet must already be the active
         ' sheet. PrintSheet activates it before calling here.
-        ws = CType(xlBook.ActiveSheet, Excel.Worksheet)
+        ws = xlBook.ActiveSheet
         If ws.Name <> Sheet Then
             MsgBox(Sheet & " Not Open", MsgBoxStyle.Exclamation, "SyreRo")
             Exit Sub
@@ -53,26 +52,17 @@ Partial Friend Class MainForm
         ' A zero BodyHeight or TitleWidth, or a TitleHeight larger than the rows above Start,
         ' gives a row or column index of 0. Excel rejects that index, and the error ends up in
         ' ErrHandler below.
-        Dim TopLeftCorner As Excel.Range = CType(ws.Cells(MyRow - TitleHeight, TitleCol), Excel.Range)
+        Dim TopLeftCorner As Excel.Range = ws.Cells(MyRow - TitleHeight, TitleCol)
         Dim BottomRightCorner As Excel.Range = ws.Cells(MyRow + BodyHeight - 1, TitleCol + TitleWidth - 1)
         Dim range As Excel.Range = ws.Range(TopLeftCorner, BottomRightCorner)
         range.Select()
 
-        Dim Pi As Double = range.Width / 72
-
-        Dim PS As PageSettings
-        PS = New PageSettings
-        Dim PaperSize1 As PaperSize
-        PaperSize1 = PS.PaperSize
-        Dim Width As Double = PaperSize1.Width / 100
-        Dim Height As Double = PaperSize1.Height / 100
         Dim t1, t2, t3, t4, t5, MyStr2 As String
         t1 = tbProject0.Text
         t2 = tbProject1.Text
         t5 = tbProject2.Text
         t3 = tbProject3.Text
         t4 = tbProject4.Text
-        Dim MyStr As String = "&12Sample Structures Inc.&10" & vbLf & MyProject & vbLf
         If Valid = "Y" Or Valid = "R" Then
             MyStr2 = "Licensed (" & ExpDate & ")"
         Else
@@ -122,9 +112,7 @@ Partial Friend Class MainForm
         Exit Sub
 
 ErrHandler:
-        Dim Err_Number As Integer
-        Err_Number = Err.Number
-        MsgBox("Error Number " & CStr(Err.Number) & " " & Err.Description, MsgBoxStyle.Exclamation, "SyreRo")
+        MsgBox("Error Number " & Err.Number & " " & Err.Description, MsgBoxStyle.Exclamation, "SyreRo")
 
     End Sub
 
@@ -141,7 +129,7 @@ ErrHandler:
         MyMsg = "Press OK to Change Default SyreRo Path to:"
         MyMsg = MyMsg & vbCr & lbPretensionPath.Text
         Dim MyButton As Short
-        MyButton = CShort(MsgBox(MyMsg, MsgBoxStyle.OkCancel, "SyreRo"))
+        MyButton = MsgBox(MyMsg, MsgBoxStyle.OkCancel, "SyreRo")
         ' MsgBox returns 1 for OK. Cancel leaves both the field and the saved setting unchanged.
         If MyButton = 1 Then
             PretensionPath = lbPretensionPath.Text
@@ -251,16 +239,14 @@ ErrHandler:
 ErrHandler:
         Me.Show()
         Cursor.Current = Cursors.Default
-        Dim Err_Number As Integer
-        Err_Number = Err.Number
-        Select Case Err_Number
+        Select Case Err.Number
             ' Any error 1004 reaching this point is reported as a missing print range.
             Case 1004
                 MsgBox("Print Range Not Set", MsgBoxStyle.Exclamation, "SyreRo")
                 Exit Sub
         End Select
 
-        MsgBox("Error Number " & CStr(Err.Number) & " " & Err.Description, MsgBoxStyle.Exclamation, "SyreRo")
+        MsgBox("Error Number " & Err.Number & " " & Err.Description, MsgBoxStyle.Exclamation, "SyreRo")
 
     End Sub
     ''' <summary>

@@ -108,7 +108,7 @@ Partial Class MainForm
         Exit Sub
 
 L0:     Dim msg As String
-        msg = "Error Number (HideSheet) " & CStr(Err.Number) & " " & Err.Description
+        msg = "Error Number (HideSheet) " & Err.Number & " " & Err.Description
         MsgBox(msg, MsgBoxStyle.Exclamation, title:="SyreRo")
 
     End Sub
@@ -131,7 +131,7 @@ L0:     Dim msg As String
         Exit Sub
 
 L0:     Dim msg As String
-        msg = "Error Number (ShowSheet) " & CStr(Err.Number) & " " & Err.Description
+        msg = "Error Number (ShowSheet) " & Err.Number & " " & Err.Description
         MsgBox(msg, MsgBoxStyle.Exclamation, title:="SyreRo")
 
 
@@ -171,7 +171,7 @@ L0:     Dim msg As String
         Exit Sub
 
 L0:     Dim msg As String
-        msg = "Error Number (ShowHideSheet) " & CStr(Err.Number) & " " & Err.Description
+        msg = "Error Number (ShowHideSheet) " & Err.Number & " " & Err.Description
         msg = msg & vbCr & "Sheet: " & Sheet
         MsgBox(msg, MsgBoxStyle.Exclamation, title:="SyreRo")
 
@@ -194,8 +194,8 @@ L0:     Dim msg As String
         Do
             ' The first name row starts two columns right of the range (columns 2 to 10). The
             ' later rows start at column 0 and run to column 9.
-            Sheet = CType(ws.Range("Visibility").Offset(-1, i).Value, String)
-            SH = CType(ws.Range("Visibility").Offset(0, i).Value, Int16)
+            Sheet = ws.Range("Visibility").Offset(-1, i).Value
+            SH = ws.Range("Visibility").Offset(0, i).Value
             ' ShowHideSheet has its own error handler, so a bad sheet name is reported there and
             ' the loop goes on to the next column. L0 here catches only failures while reading WS.
             ShowHideSheet(Sheet, SH)
@@ -204,24 +204,24 @@ L0:     Dim msg As String
 
         i = 0
         Do
-            Sheet = CType(ws.Range("Visibility").Offset(3, i).Value, String)
-            SH = CType(ws.Range("Visibility").Offset(4, i).Value, Int16)
+            Sheet = ws.Range("Visibility").Offset(3, i).Value
+            SH = ws.Range("Visibility").Offset(4, i).Value
             ShowHideSheet(Sheet, SH)
             i = i + 1
         Loop While i <= 9
 
         i = 0
         Do
-            Sheet = CType(ws.Range("Visibility").Offset(7, i).Value, String)
-            SH = CType(ws.Range("Visibility").Offset(8, i).Value, Int16)
+            Sheet = ws.Range("Visibility").Offset(7, i).Value
+            SH = ws.Range("Visibility").Offset(8, i).Value
             ShowHideSheet(Sheet, SH)
             i = i + 1
         Loop While i <= 9
 
         i = 0
         Do
-            Sheet = CType(ws.Range("Visibility").Offset(11, i).Value, String)
-            SH = CType(ws.Range("Visibility").Offset(12, i).Value, Int16)
+            Sheet = ws.Range("Visibility").Offset(11, i).Value
+            SH = ws.Range("Visibility").Offset(12, i).Value
             ShowHideSheet(Sheet, SH)
             i = i + 1
         Loop While i <= 9
@@ -230,7 +230,7 @@ L0:     Dim msg As String
         Exit Sub
 
 L0:     Dim msg As String
-        msg = "Error Number (SetVis) " & CStr(Err.Number) & " " & Err.Description
+        msg = "Error Number (SetVis) " & Err.Number & " " & Err.Description
         msg = msg & vbCr & Sheet & " i=" & CStr(i)
 
         MsgBox(msg, MsgBoxStyle.Exclamation, title:="SyreRo")
@@ -607,7 +607,7 @@ L0:     Dim msg As String
         End If
         Exit Sub
 ' The End statement stops the application at once, after this message.
-L0:     msg = "Error Number " & CStr(Err.Number) & " " & Err.Description
+L0:     msg = "Error Number " & Err.Number & " " & Err.Description
         msg = msg & vbCr & "SyreRo will now end"
         MsgBox(msg, MsgBoxStyle.Exclamation, title:="SyreRo")
 

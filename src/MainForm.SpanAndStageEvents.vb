@@ -41,8 +41,6 @@ L0:
         Cursor.Current = Cursors.Default
         Show()
         Beep()
-        Dim ER As Integer
-        ER = Err.Number
         MsgBox("Error Number - Calculate B" & Err.Number & " " & Err.Description, MsgBoxStyle.Exclamation, "SyreRo")
     End Sub
 
@@ -129,7 +127,7 @@ L0:
         ' 4 is 5.
         Dim TabNew As Int16
         Dim TabOld As Int16
-		TabOld = CShort(Val(CStr(SSTab1.SelectedIndex)))
+		TabOld = SSTab1.SelectedIndex
 		If obStage1.Checked = True Then
 			TabNew = 1
 			MyRow = 1

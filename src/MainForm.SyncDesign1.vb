@@ -8,7 +8,6 @@ Partial Friend Class MainForm
     ''' </summary>
     Private Sub cmdSyncD1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSyncD1.Click
         Dim i As Single
-        Dim SyncD1 As Boolean = False
         Dim CheckError As Boolean
         Dim TempError As String
         On Error GoTo Err_Hand

@@ -26,7 +26,7 @@ Partial Friend Class MainForm
         Dim sngLGDK As Single = 0
         Dim sngSEDG As Single = 0
         Dim sngD, Length, sngMinHDP As Single
-        Dim sngDst3a, sngDst4a, sngDst5a, sngDst6, sngDst7, sngDst8, sngDst10, sngDstPrm1 As Single
+        Dim sngDst3a, sngDst4a, sngDst5a, sngDst6, sngDst7, sngDst8, sngDst10 As Single
         '
         On Error GoTo 0
         'See if Data on Design 1 Worksheet is Synchronized: if not stop sub
@@ -53,7 +53,7 @@ Partial Friend Class MainForm
         ws = xlBook.Worksheets("SECT1")
         ' The girder depth is the upper limit for the first draped strand distance of each group
         ' checked below.
-        sngD = CSng(ws.Range("Girder").Offset(5, 0).Value)
+        sngD = ws.Range("Girder").Offset(5, 0).Value
         'Check Errors on 2D1 Number of Debonded Strands in Layer 1
         'If Error Then Set Error Message & Limit To Button Click
         ws = xlBook.Worksheets("STR ENDS")
@@ -63,10 +63,10 @@ Partial Friend Class MainForm
         ws.Unprotect("WORKSHEET_PASSWORD")
         ww = xlBook.Worksheets("WS1")
         ww.Unprotect("WORKSHEET_PASSWORD")
-        Length = CSng(ww.Range("SpanLength").Text)
+        Length = ww.Range("SpanLength").Text
         wi = xlBook.Worksheets("INFO")
-        sngLGDK = CSng(wi.Range("_Geo1").Value)
-        sngSEDG = CSng(wi.Range("_Geo2").Value)
+        sngLGDK = wi.Range("_Geo1").Value
+        sngSEDG = wi.Range("_Geo2").Value
         ' This is the shortest allowed hold-down distance: _Geo1 less _Geo2 less LgthtoBrg, e.g.
         ' 120 - 1.5 - 0.75 = 117.75. The group 1 check below uses the same expression.
         sngMinHDP = sngLGDK - sngSEDG - Val(wi.Range("LgthtoBrg").Text)
@@ -150,12 +150,12 @@ Partial Friend Class MainForm
         'Set Resistance Diagrid Distance & Spacing of First Draped Strand (Group 1)
         '
         'Distance to ... of First Draped Strand in Group 1
-        sngDst3a = CSng(Val(tb2D3a.Text))
-        sngDst4a = CSng(Val(tb2D4a.Text))
-        sngDst5a = CSng(Val(tb2D5a.Text))
-        sngDst6 = CSng(Val(tb2D6.Text))
-        sngDst7 = CSng(Val(tb2D7.Text))
-        sngDst8 = CSng(Val(tb2D8.Text))
+        sngDst3a = Val(tb2D3a.Text)
+        sngDst4a = Val(tb2D4a.Text)
+        sngDst5a = Val(tb2D5a.Text)
+        sngDst6 = Val(tb2D6.Text)
+        sngDst7 = Val(tb2D7.Text)
+        sngDst8 = Val(tb2D8.Text)
         'Set Diagrad Distance & Spacing Worksheet Group 1 Data
         ws2 = xlBook.Worksheets("STR GR1")
         ws2.Unprotect("WORKSHEET_PASSWORD")
@@ -380,7 +380,7 @@ Partial Friend Class MainForm
             '
             'Set Draped Strand Proposed Hold Down Bursting Force Data
             ws = xlBook.Worksheets("STR BONDED")
-            GRDVLDG = CSng(ws.Range("FullyBonded").Text)
+            GRDVLDG = ws.Range("FullyBonded").Text
             '
 
             'Set Diagrad Distance Data Group 2 and Group 3 Are Greater Than Previous Group/Losses
@@ -394,7 +394,7 @@ Partial Friend Class MainForm
                 SyncD2Err = SyncD2Error(ErrMessage)
             End If
             '
-            sngDst8 = CSng(Val(tb2D8.Text))
+            sngDst8 = Val(tb2D8.Text)
             If tb2D8.Visible And sngDst8 <= sngDst7 Then
                 ErrMessage = "Distance from Girder End To Hold-down Point For Group 2 Must Be <" & " Group 3 (" &
                  tb2D8.Text & ")"
@@ -425,7 +425,7 @@ Partial Friend Class MainForm
                 End If
             End If
             'Distance from Girder End To Construction Supports: check values
-            sngDst10 = CSng(Val(tb2D10.Text))
+            sngDst10 = Val(tb2D10.Text)
             ' When group 1 has a hold-down, the construction supports must lie strictly inside it.
             ' For example, supports at 3 require a hold-down beyond 3.
             If sngDst6 > 0 And sngDst6 <= sngDst10 Then
@@ -484,7 +484,7 @@ Partial Friend Class MainForm
             ' tb1D3b is a percent, and NeedFX ends as a fraction to match the JackingForce cell.
             ' For example, 72 gives 0.72. 80 is capped to 0.75, and the text box and cell are
             ' rewritten to 75 and 0.750.
-            NeedFX = CSng(Val(tb1D3b.Text))
+            NeedFX = Val(tb1D3b.Text)
             If NeedFX > 75 Then
                 MsgBox("Max. Jacking Force May Not Exceed 75",
                        MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "SyreRo")
@@ -599,7 +599,6 @@ Partial Friend Class MainForm
         'Set Initial Prestress on WS1 Sheet
         wi = xlBook.Worksheets("INFO")
         ws = xlBook.Worksheets("STR ENDS")
-        sngDstPrm1 = CSng(Val(tb2D11.Text))
         ' Converged starts True so that no convergence error is added when the chain below is
         ' skipped, either after an earlier error or when tbProp13 is nonzero.
         Converged = True

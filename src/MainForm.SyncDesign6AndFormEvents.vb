@@ -19,7 +19,6 @@ Partial Friend Class MainForm
     Private Sub cmdSyncD6_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles cmdSyncD6.Click
         Dim ST1 As String
         Dim ST2 As String
-        Dim MyReal As Double
         Dim newinputerror As Boolean
         Dim Count As Integer
         Dim errext As Short
@@ -204,7 +203,6 @@ ErrorHandler:
         lbProgress.Visible = False
         SplashScreen.Close()
         Me.Show()
-        Dim i As String
         Dim ctl As Control
         Dim gb As Control
         ' Auto-select handlers are attached only to text boxes directly on a tab page or inside a
@@ -220,7 +218,6 @@ ErrorHandler:
                     If TypeOf gb Is System.Windows.Forms.GroupBox Then
                         For Each tb As Control In gb.Controls
                             If TypeOf tb Is System.Windows.Forms.TextBox Then
-                                i = tb.Name
                                 AddHandler tb.Enter, AddressOf AutoSelectEnter
                                 AddHandler tb.Click, AddressOf AutoSelectClick
 

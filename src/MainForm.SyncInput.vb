@@ -2,9 +2,8 @@ Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
 
     Private Sub cmdSyncI_Click(sender As Object, e As EventArgs) Handles cmdSyncI.Click
-        Dim SyncIDesTypeOk, Ierror As Boolean
+        Dim Ierror As Boolean
         Dim Lmsg As String
-        Dim LastBFrameSpan As String = "" ' 2/2018
 
 ' GoTo -1 only resets the current error; no handler is installed, so exceptions leave the
 ' procedure.
@@ -27,7 +26,6 @@ On Error GoTo -1 ' 2/2018
         wi.Range("Project").Offset(4, 0).Value = tbProject4.Text
         wi.Range("Project").Offset(5, 0).Value = tbProject5.Text
 
-        Dim LC2_xL_R As Single
         Dim Loc As Decimal = Val(tbDesignLocation.Text) ' 9/2019
         Dim blSpan As Short = Val(coSpan.Text) ' 12/2020
         ' Midspan (0.5) counts as the left side.
@@ -39,7 +37,6 @@ On Error GoTo -1 ' 2/2018
         ' IFactor must start at 0 because the location checks below use -1 to mark an error.
         IFactor = 0
         ChangeDesignStage() ' 2/2018
-        SyncIDesTypeOk = False
 
         ws = xlBook.Worksheets.Item("WS1") ' 6/2019
         ws.Unprotect(PW)
@@ -305,8 +302,6 @@ On Error GoTo -1 ' 2/2018
                 Ierror = SyncIError(Lmsg)
             End If
             ws.Range("LeftInt").Offset(4, 0).Value = Format(Val(tbGeo7L.Text), "####0.000")
-
-            LC2_xL_R = (Val(tbGeo1.Text) - Val(tbGeo2.Text)) / 2
 
 
             If Val(tbGeo2.Text) >= Val(tbGeo1.Text) Then

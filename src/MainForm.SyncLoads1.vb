@@ -16,19 +16,19 @@ Partial Friend Class MainForm
         strCause = "Load Factor During Construction - Dead - Is INVALID"
         ' Val reads only the leading number, so blank or non-numeric text counts as 0 and passes;
         ' only a negative value is flagged. The raw text is written to the cell either way.
-        If Val(tb1L1.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1L1.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("MaxMoment").Offset(2, 2).Value = tb1L1.Text
 
         strCause = "Load Factor During Construction - Live - Is INVALID"
-        If Val(tb1L2.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1L2.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("UseLLF").Value = tb1L2.Text
 
         strCause = "Load Factor During Construction - Girders - Is INVALID"
-        If Val(tb1L3.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1L3.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("MaxMoment").Offset(0, 2).Value = tb1L3.Text
 
         strCause = "Load Factor During Construction - Deck - Is INVALID"
-        If Val(tb1L4.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1L4.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("MaxMoment").Offset(1, 2).Value = tb1L4.Text
 
         ' Row MyRow of the frame's ConstrSuper3 and ConstrSuper1 blocks feeds rows 2 and 3 of
@@ -94,25 +94,25 @@ Partial Friend Class MainForm
 
 
         strCause = "Completed Stucture Dead Load Case 1 Max Factor Is INVALID"
-        If Val(tb1LD1a.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LD1a.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(0, 3).Value = tb1LD1a.Text
         strCause = "Completed Stucture Dead Load Case 2 Max Factor Is INVALID"
-        If Val(tb1LD2a.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LD2a.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(1, 3).Value = tb1LD2a.Text
         strCause = "Completed Stucture Dead Load Case 3 Max Factor Is INVALID"
-        If Val(tb1LD3a.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LD3a.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(2, 3).Value = tb1LD3a.Text
 
         strCause = "Completed Stucture Dead Load Case 1 Min Factor Is INVALID"
-        If Val(tb1LD1b.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LD1b.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ' Min factors sit 17 rows below the matching max factors and one column to the left. For
         ' example, dead case 1 max is at (0, 3) and its min is at (17, 2).
         ws.Range("DSmom").Offset(17, 2).Value = tb1LD1b.Text
         strCause = "Completed Stucture Dead Load Case 2 Min Factor Is INVALID"
-        If Val(tb1LD2b.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LD2b.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(18, 2).Value = tb1LD2b.Text
         strCause = "Completed Stucture Dead Load Case 3 Min Factor Is INVALID"
-        If Val(tb1LD3b.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LD3b.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(19, 2).Value = tb1LD3b.Text
 
         ' The two UsingMaxMin cells act as a pair in which exactly one holds "1". If the min
@@ -127,19 +127,19 @@ Partial Friend Class MainForm
         End If
 
         strCause = "Completed Stucture Uniform Superimposed Dead Load Case 1 Max Factor Is INVALID"
-        If Val(tb1LU1a.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LU1a.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(5, 3).Value = tb1LU1a.Text
         strCause = "Completed Stucture Uniform Superimposed Dead Load Case 2 Max Factor Is INVALID"
-        If Val(tb1LU2a.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LU2a.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(6, 3).Value = tb1LU2a.Text
         strCause = "Completed Stucture Uniform Superimposed Dead Load Case 3 Max Factor Is INVALID"
-        If Val(tb1LU3a.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LU3a.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(7, 3).Value = tb1LU3a.Text
         strCause = "Completed Stucture Uniform Superimposed Dead Load Case 4 Max Factor Is INVALID"
-        If Val(tb1LU4a.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LU4a.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(8, 3).Value = tb1LU4a.Text
         strCause = "Wingwall Forces Max Factor Is INVALID"
-        If Val(tb1LU5a.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LU5a.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(9, 3).Value = tb1LU5a.Text
         ' IncludeWing gets numbers 1/0, while UsingMaxMin gets the strings "1"/"0".
         If cbWingwall.Checked = True Then
@@ -149,19 +149,19 @@ Partial Friend Class MainForm
         End If
 
         strCause = "Completed Stucture Uniform Superimposed Dead Load Case 1 Min Factor Is INVALID"
-        If Val(tb1LU1b.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LU1b.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(22, 2).Value = tb1LU1b.Text
         strCause = "Completed Stucture Uniform Superimposed Dead Load Case 2 Min Factor Is INVALID"
-        If Val(tb1LU2b.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LU2b.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(23, 2).Value = tb1LU2b.Text
         strCause = "Completed Stucture Uniform Superimposed Dead Load Case 3 Min Factor Is INVALID"
-        If Val(tb1LU3b.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LU3b.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(24, 2).Value = tb1LU3b.Text
         strCause = "Completed Stucture Uniform Superimposed Dead Load Case 4 Min Factor Is INVALID"
-        If Val(tb1LU4b.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LU4b.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(25, 2).Value = tb1LU4b.Text
         strCause = "Wingwall Forces Min Factor Is INVALID"
-        If Val(tb1LU5b.Text) * 1.0# < 0 Then hasSyncError = SyncL1Error(strCause)
+        If Val(tb1LU5b.Text) < 0 Then hasSyncError = SyncL1Error(strCause)
         ws.Range("DSmom").Offset(26, 2).Value = tb1LU5b.Text
 
         ' Row 1 of UsingMaxMin holds the superimposed-load choice and row 0 holds the dead-load

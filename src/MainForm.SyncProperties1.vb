@@ -10,8 +10,8 @@ Partial Friend Class MainForm
         wf = xlFrame.Worksheets(WSheet)
         ' Value at row MyRow below the named range, moved toward the next row by the fraction
         ' IFactor.
-        Interpolate = CSng(wf.Range(Rng).Offset(MyRow, Off).Value) 'PJ8
-        Dim M1 As Single = CSng(wf.Range(Rng).Offset(MyRow + 1, Off).Value)
+        Interpolate = wf.Range(Rng).Offset(MyRow, Off).Value 'PJ8
+        Dim M1 As Single = wf.Range(Rng).Offset(MyRow + 1, Off).Value
         ' IFactor 0 returns the MyRow value and 1 returns the next row's value. For example, 0.20
         ' and 0.30 with IFactor 0.25 give 0.225.
         Interpolate += (M1 - Interpolate) * IFactor
@@ -135,7 +135,7 @@ L0:
             ' Any other error ends the application immediately.
             Case Else
                 Dim ErrorString As String
-                ErrorString = "Error Number (cmdSyncP1) " & CStr(Err.Number) & " " & Err.Description
+                ErrorString = "Error Number (cmdSyncP1) " & Err.Number & " " & Err.Description
                 ErrorString += vbCr & "SyreRo will now End"
                 MsgBox(ErrorString, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "SyreRo")
                 End

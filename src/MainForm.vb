@@ -139,13 +139,4 @@ Partial Class MainForm
     Public ValidIgnore As Boolean
     Public BackTo1 As Boolean
 
-    ''' <summary>
-    ''' Declared without WithEvents, so Handles clauses cannot bind to it and handlers need
-    ''' AddHandler. DoWork runs on a thread-pool thread and must not touch the controls above.
-    ''' ProgressChanged and RunWorkerCompleted are raised on the UI thread when RunWorkerAsync is
-    ''' called from it. RunWorkerAsync while IsBusy is True throws InvalidOperationException, and
-    ''' ReportProgress throws unless WorkerReportsProgress is True.
-    ''' </summary>
-    Private _backgroundworker1 As System.ComponentModel.BackgroundWorker
-
 End Class

@@ -42,9 +42,8 @@ Partial Friend Class MainForm
                 If t < 0.1 And e = 0 And e2 = 1 Then
                     Dim Msg As String = "Error On " & MyWorksheet & " Worksheet"
                     Msg = Msg & vbCr & "Press OK To Fix Design, Press Cancel To Ignore"
-                    ' OK returns 1.
                     Dim i As Short = MsgBox(Msg, MsgBoxStyle.OkCancel, "SyreRo")
-                    If i = 1 Then
+                    If i = MsgBoxResult.Ok Then
                         EM = "See Error On " & MyWorksheet & " Worksheet, Revise Design"
                         MsgBox(EM, MsgBoxStyle.Information, "SyreRo")
                         ws.Protect("WORKSHEET_PASSWORD")

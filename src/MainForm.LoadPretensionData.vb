@@ -526,7 +526,7 @@ exit_do:
             answer = "Stage 1 Design not Complete"
             answer = answer & vbCr & "DesignFor reset to Stage 1"
 
-            MsgBox(answer, 64, "SyreRo")
+            MsgBox(answer, MsgBoxStyle.Information, "SyreRo")
 
             ww.Unprotect("SHEET_PASSWORD_PLACEHOLDER")
             ww.Range("DesignFor").Value = "1"

@@ -64,8 +64,8 @@ Partial Friend Class MainForm
                 My.Settings.Save()
                 lbPretensionPath.Text = PretensionPath
                 ans = MsgBox("Click OK to Download Example Workbook (SyreRo Example v" & ModelVersion & ".zip)", vbOKCancel, "SyreRo")
-                ' MsgBox returns 1 for OK. Choosing download returns without opening a workbook.
-                If ans = 1 Then
+                ' Choosing download returns without opening a workbook.
+                If ans = MsgBoxResult.Ok Then
                     GetExampleFile()
                     Exit Sub
                 End If

@@ -137,8 +137,8 @@ Partial Friend Class MainForm
                 msg += ControlChars.Cr + "Click Cancel to turn off Forces Validation for now"
                 Dim replyValid As Short
                 replyValid = MsgBox(msg, vbOKCancel, "SyreRo")
-                ' 1 is MsgBoxResult.OK. Cancel, or closing the box, sets ValidIgnore instead.
-                If replyValid = 1 Then
+                ' Cancel, or closing the box, sets ValidIgnore instead.
+                If replyValid = MsgBoxResult.Ok Then
                     BackTo1 = True
                 Else : ValidIgnore = True
                 End If

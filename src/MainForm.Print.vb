@@ -130,8 +130,8 @@ ErrHandler:
         MyMsg = MyMsg & vbCr & lbPretensionPath.Text
         Dim MyButton As Short
         MyButton = MsgBox(MyMsg, MsgBoxStyle.OkCancel, "SyreRo")
-        ' MsgBox returns 1 for OK. Cancel leaves both the field and the saved setting unchanged.
-        If MyButton = 1 Then
+        ' Cancel leaves both the field and the saved setting unchanged.
+        If MyButton = MsgBoxResult.Ok Then
             PretensionPath = lbPretensionPath.Text
             My.MySettingsProperty.Settings.MyPretensionPath = PretensionPath
             ' Save writes the setting to disk, so the path survives a restart.

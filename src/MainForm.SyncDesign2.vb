@@ -470,9 +470,9 @@ Partial Friend Class MainForm
         If Not SyncD2Err Then
             ww = xlBook.Worksheets("WS1")
             ww.Unprotect("WORKSHEET_PASSWORD")
-            ' 2 is the Cancel result, so the per-step prompt at each force increase is shown only
-            ' when a Developer registration answered OK (1) here.
-            answer = 2
+            ' Starting at Cancel, the per-step prompt at each force increase is shown only
+            ' when a Developer registration answered OK here.
+            answer = MsgBoxResult.Cancel
             If RegStatus = "Developer" Then answer = MsgBox("Hey Sam - Press OK to Step Through Jacking Force Iterations",
                                                              MsgBoxStyle.OkCancel, "SyreRo")
             'Freeze Screen / Wait Cursor
@@ -522,10 +522,10 @@ Partial Friend Class MainForm
                     If Val(ws.Range("JackingForce").Value) < NeedFX Then
                         ' Answering Cancel leaves the sub at once, and nothing after the loop
                         ' runs.
-                        If answer = 1 Then
+                        If answer = MsgBoxResult.Ok Then
                             answer = MsgBox(
                                 "Press OK to Increase Jacking Force by 1%", MsgBoxStyle.OkCancel, "SyreRo")
-                            If answer = 2 Then
+                            If answer = MsgBoxResult.Cancel Then
                                 Exit Sub
                             End If
                         End If
@@ -571,7 +571,7 @@ Partial Friend Class MainForm
                     Msg = "Error on STR MID Worksheet"
                     Msg = Msg & Chr(13) & "Press OK to Fix Design, Press Cancel to Ignore"
                     answer = MsgBox(Msg, MsgBoxStyle.OkCancel, "SyreRo")
-                    If answer = 1 Then
+                    If answer = MsgBoxResult.Ok Then
                         SyncD2Err = True
                         ErrMessage = "See ERROR on STR MID Worksheet, Revise Design"
                         SyncD2Err = SyncD2Error(ErrMessage)

@@ -139,9 +139,8 @@ Partial Friend Class MainForm
             ww.range("Sidewalks").Value = 3
         End If
 
-        ' MsgBox returns 1 for OK and 2 for Cancel. The default of 2 skips the step-by-step
-        ' display unless developer mode answers OK.
-        TestForIter = 2
+        ' The default of Cancel skips the step-by-step display unless developer mode answers OK.
+        TestForIter = MsgBoxResult.Cancel
         StepCount = 0
         ErrMsg = "Unable To Converge - Correct Errors Reported"
         If RegStatus = "Developer" Then
@@ -162,13 +161,13 @@ Partial Friend Class MainForm
                 ' Converged only when the two values agree within 1 and the ErrULS flag reads
                 ' zero. Both conditions are needed.
                 If Math.Abs(Increment) < 1 And Value1 = 0 Then Exit Do
-                ' After 50 steps the user decides. OK (1) marks the design as failed and Cancel
-                ' (2) ignores it. Either way the search stops.
+                ' After 50 steps the user decides. OK marks the design as failed and Cancel
+                ' ignores it. Either way the search stops.
                 If StepCount = 50 Then
                     MsgText = "Error On ULS P Worksheet"
                     MsgText = MsgText + Chr(13) + "Press OK To Fix Design, Press Cancel To Ignore"
                     TestForIter = MsgBox(MsgText, MsgBoxStyle.OkCancel, "SyreRo")
-                    If TestForIter = 1 Then DesignError = True Else DesignError = False
+                    If TestForIter = MsgBoxResult.Ok Then DesignError = True Else DesignError = False
                     GoTo ExitNow
                 End If
                 ' Step search: AssumeULS starts 100 below the first guess and keeps moving. Each
@@ -184,11 +183,11 @@ Partial Friend Class MainForm
                     Iterations = Iterations / 10
                 End If
                 StepCount = StepCount + 1
-                If TestForIter = 1 Then
+                If TestForIter = MsgBoxResult.Ok Then
                     Value1 = MsgBox("Delta = " & Increment & " , Press OK To Continue", MsgBoxStyle.OkCancel, "SyreRo")
                     ' Cancel while stepping leaves the sub without marking an error or changing
                     ' tabs. The button stays enabled, so the tab still counts as unsynchronized.
-                    If Value1 = 2 Then
+                    If Value1 = MsgBoxResult.Cancel Then
                         ws.Protect("X1ol0O{Abz2TdQ%72mD")
                         Exit Sub
                     End If
@@ -203,7 +202,7 @@ ExitNow:
                 wi.Unprotect("X1ol0O{Abz2TdQ%72mD")
                 'MOVE STR ENDS CURSOR
 
-                Value1 = 2
+                Value1 = MsgBoxResult.Cancel
                 If RegStatus = "Developer" Then
                     Value1 = MsgBox("Hey Sam - Press OK To Step Through Jacking Force Iterations", MsgBoxStyle.OkCancel, "SyreRo")
                 End If
@@ -281,7 +280,7 @@ Rt2SUP:
                     wi.Unprotect("X1ol0O{Abz2TdQ%72mD")
                     wi.range("JackingForce2").Value = wi.range("JackingForce2").Value + 0.01
                     Label199.Text = "Jacking Force % Increased To " & wi.range("JackingForce2").Value * 100
-                    If Value1 = 1 Then
+                    If Value1 = MsgBoxResult.Ok Then
                         MsgText = "Jacking Force Increased, Press OK or Enter to Continue"
                         MsgBox(MsgText, MsgBoxStyle.Information, "SyreRo")
 

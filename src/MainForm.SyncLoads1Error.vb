@@ -4,10 +4,8 @@ Partial Class MainForm
     Function SyncL1Error(ByVal EM As String) As Boolean
         ' Modal box, so SyncError updates only after it closes.
         MsgBox(EM, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "SyreRo")
-        ' Always True.
-        Dim result As Boolean = True
         SyncError = EM
-        Return result
+        Return True
 
     End Function
 

@@ -110,7 +110,7 @@ Partial Friend Class MainForm
 		If cbL2a.Checked = True Or cbL2b.Checked = True Then
 			ErMsg = "All Temperature effects, Creep and Differential Shrinkage"
 			ErMsg = ErMsg & vbCr & "will only be included if they increase the Load effect"
-			MsgBox(ErMsg, 48, "SyreRo")
+			MsgBox(ErMsg, MsgBoxStyle.Exclamation, "SyreRo")
 		End If
 		
 		ws = xlBook.Worksheets("CONSTR")
@@ -199,14 +199,14 @@ syncErr:
 				Exit Sub
 			' Type mismatch: md names the entry being processed.
 			Case 13
-				MsgBox(md, 48, "SyreRo")
+				MsgBox(md, MsgBoxStyle.Exclamation, "SyreRo")
 				Exit Sub
 			Case Else
 				ErMsg = "Error Number (cmdSyncL2) " & Err.Number & " " & Err.Description
 		End Select
 		' End stops the whole application at once, without form closing events.
 		ErMsg = ErMsg & vbCr & "SyreRo will now End"
-		MsgBox(ErMsg, 48, "SyreRo")
+		MsgBox(ErMsg, MsgBoxStyle.Exclamation, "SyreRo")
 		End
 	End Sub
 End Class

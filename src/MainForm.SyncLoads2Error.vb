@@ -2,12 +2,9 @@ Partial Class MainForm
     Inherits Form
 
     Public Function SyncL2Error(EM As String) As Boolean
-        ' 48 shows the warning icon; 0 gives only an OK button.
-        MsgBox(EM, 48 + 0, "SyreRo")
-        Dim result As Boolean
-        result = True
+        MsgBox(EM, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "SyreRo")
         SyncError = EM
-        Return result
+        Return True
     End Function
 
 End Class

@@ -117,23 +117,4 @@ Partial Friend Class MainForm
 
 #End Region
 #End Region
-
-
-#Region "COMMAND BUTTONS"
-#Region "STRAND"
-
-#End Region
-#End Region
-
-#Region "TRANSFER SECTION"
-
-#End Region
-
-#Region "DESIGN SECTION"
-
-#End Region
-
-#Region "FILLING RESULTS WITH SPLITED BONDED TENDONS"
-
-#End Region
 End Class

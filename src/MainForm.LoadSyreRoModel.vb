@@ -1,8 +1,6 @@
 Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
 
-    ' global variables
-
     Private Sub cmdLoadPretension_Click(eventSender As Object, eventArgs As EventArgs) Handles cmdLoadPretension.Click
 
         On Error GoTo ErrHandler

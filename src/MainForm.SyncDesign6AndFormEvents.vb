@@ -4,8 +4,6 @@ Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
 
 
-	' Excel Interop Functions
-
     ''' <summary>
     ''' Returns True so callers can assign the result straight to their error flag. The message is
     ''' also kept in SyncError for the status label.

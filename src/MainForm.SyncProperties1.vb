@@ -3,8 +3,6 @@ Option Explicit On
 
 Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
-#Region "Windows Form Designer generated code "
-#End Region
     Function Interpolate(ByVal WSheet As String, ByVal Rng As String, ByVal Off As Integer) As Single
         'Interpolates Prestress Loss Coefficients from Frame using IFactor
         wf = xlFrame.Worksheets(WSheet)

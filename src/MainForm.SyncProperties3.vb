@@ -1,8 +1,5 @@
 Partial Friend Class MainForm
   Inherits System.Windows.Forms.Form
-#Region "Declaration"
-
-#End Region
 #Region "Tab 3 Properties 3"
   ''' <summary>
   ''' Validates the end-region inputs and writes each one to SECT2 even when it fails a check, so

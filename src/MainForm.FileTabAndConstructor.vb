@@ -30,18 +30,9 @@ Partial Class MainForm
 
     Public SBSini As Short = 0
     Public Optimizing As Boolean = False
-    ''' <summary>
-    ''' VB bounds are upper indices, so this holds 126 rows (0 to 125) by 11 columns (0 to 10).
-    ''' </summary>
     Public StdSections(125, 10) As String
     Public MyBytes As Long = 0
-    ''' <summary>
-    ''' Holds 6 by 16 entries, with indices 0 to 5 and 0 to 15.
-    ''' </summary>
     Public LFTable(5, 15) As String
-    ''' <summary>
-    ''' Created for each MainForm instance in the constructor, before InitializeComponent runs.
-    ''' </summary>
     Friend ExcelGlobal_definst As New Excel.Global
 
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -7,12 +7,6 @@ Partial Class MainForm
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' These fields only declare the controls. Creating them, choosing each one's parent container,
-    ''' and setting layout and tab order all happen in InitializeComponent, so reordering these
-    ''' lines changes nothing on screen. ToolTip1 is Public while the controls are Friend, so code
-    ''' outside this assembly can reach the tooltip but not the controls.
-    ''' </summary>
     Public ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents lb4D1 As System.Windows.Forms.Label
     Friend WithEvents Label302 As System.Windows.Forms.Label
@@ -60,42 +54,16 @@ Partial Class MainForm
     Friend WithEvents tb2DL3 As System.Windows.Forms.TextBox
     Friend WithEvents Label310 As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' String fields start as Nothing, not as an empty string. The = operator treats Nothing and ""
-    ''' as equal, but calling a member such as Length or Trim on Nothing throws
-    ''' NullReferenceException.
-    ''' </summary>
     Public FileStatus As String
-    ''' <summary>
-    ''' Because this is declared As Object, member access and operators on it are resolved at run
-    ''' time. A value of an unexpected type fails only when that line executes.
-    ''' </summary>
     Public PretensionStatus As Object
     Public PretensionPath As String
-    ''' <summary>
-    ''' Short holds -32,768 to 32,767, and assigning 40000 throws OverflowException. The same range
-    ''' applies to SBSini and DivSuper.
-    ''' </summary>
     Public Starting As Short
-    ''' <summary>
-    ''' Point is a value type, so reading this field gives a copy. It is (0, 0) until assigned.
-    ''' </summary>
     Public MainLocation As System.Drawing.Point
-    ''' <summary>
-    ''' Workbook references are COM objects held through runtime callable wrappers. They are usable
-    ''' only while the workbook is open in Excel; calls through them after it closes throw
-    ''' COMException.
-    ''' </summary>
     Public xlBook As Microsoft.Office.Interop.Excel.Workbook
     Public xlFrame As Microsoft.Office.Interop.Excel.Workbook
     Public xlImport As Microsoft.Office.Interop.Excel.Workbook
 
 
-    ''' <summary>
-    ''' Each worksheet field holds its own reference, separate from the workbook fields above.
-    ''' Closing or replacing a workbook does not clear them, so a sheet field can still point into a
-    ''' workbook that is gone. Cell indices on a worksheet are 1-based: Cells(1, 1) is A1.
-    ''' </summary>
     Public wd As Microsoft.Office.Interop.Excel.Worksheet
     Public wf As Microsoft.Office.Interop.Excel.Worksheet
     Public wf2 As Microsoft.Office.Interop.Excel.Worksheet
@@ -123,18 +91,8 @@ Partial Class MainForm
     Public Side As String
     Public ClassCD As String
     Public Density As String
-    ''' <summary>
-    ''' Integer is a 32-bit signed value.
-    ''' </summary>
     Public MyRow As Integer
-    ''' <summary>
-    ''' Single keeps about seven significant digits. A Double such as 1.23456789 stored here comes
-    ''' back as roughly 1.2345679.
-    ''' </summary>
     Public IFactor As Single
-    ''' <summary>
-    ''' These flags are False until assigned.
-    ''' </summary>
     Public CheckValid As Boolean
     Public ValidIgnore As Boolean
     Public BackTo1 As Boolean

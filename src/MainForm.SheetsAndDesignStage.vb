@@ -5,7 +5,7 @@ Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Wired to cmdTutorial.Click. Opens the page in the default browser.
+    ''' Opens the page in the default browser.
     ''' </summary>
     Private Sub cmdTutorial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTutorial.Click
 

@@ -1,6 +1,7 @@
 Option Strict Off
 Option Explicit On
 
+Imports System.Drawing.Printing
 Imports Microsoft.Office.Interop
 
 Partial Friend Class MainForm
@@ -57,6 +58,12 @@ Partial Friend Class MainForm
         Dim range As Excel.Range = ws.Range(TopLeftCorner, BottomRightCorner)
         range.Select()
 
+        Dim PS As PageSettings
+        PS = New PageSettings
+        Dim PaperSize1 As PaperSize
+        PaperSize1 = PS.PaperSize
+        Dim Width As Double = PaperSize1.Width / 100
+        Dim Height As Double = PaperSize1.Height / 100
         Dim t1, t2, t3, t4, t5, MyStr2 As String
         t1 = tbProject0.Text
         t2 = tbProject1.Text

@@ -5,7 +5,7 @@ Partial Class MainForm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeDesign2And3Layout()
         Me.Label104.Size = New System.Drawing.Size(142, 16)
         Me.Label104.TabIndex = 144
         Me.Label104.Text = "Layer 1:"

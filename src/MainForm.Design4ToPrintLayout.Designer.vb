@@ -5,7 +5,7 @@ Partial Class MainForm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeDesign4ToPrintLayout()
         Me.gbNegMomReg.Controls.Add(Me.Label154)
         Me.gbNegMomReg.Controls.Add(Me.Label152)
         Me.gbNegMomReg.Location = New System.Drawing.Point(9, 222)

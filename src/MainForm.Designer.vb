@@ -1115,13 +1115,13 @@ Partial Class MainForm
         Me.lbProgress.TabIndex = 592
         Me.lbProgress.Text = "Download Progress:"
         Me.lbProgress.TextAlign = System.Drawing.ContentAlignment.TopRight
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
-        Me.InitializeComponentPart8()
+        Me.InitializeInputToProperties2Layout()
+        Me.InitializeProperties3ToLoads2Layout()
+        Me.InitializeLoads2And3Layout()
+        Me.InitializeLoads4ToDesign1Layout()
+        Me.InitializeDesign2And3Layout()
+        Me.InitializeDesign4ToPrintLayout()
+        Me.InitializePrintLayout()
     End Sub
 
 End Class

@@ -5,7 +5,7 @@ Partial Class MainForm
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeLoads4ToDesign1Layout()
         Me.Label220.TabIndex = 172
         Me.Label220.Text = "Left"
         '

@@ -2,7 +2,7 @@ Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeProperties3ToLoads2Layout()
         '
         'Label44
         '

@@ -299,17 +299,6 @@ Partial Friend Class MainForm
 
         ws.Protect(Password:="X1ol0O{Abz2TdQ%72mD")
 
-        ' Populate STR BONDED Worksheet
-        If vint >= 30002 Then
-            ws = xlBook.Worksheets("STR BONDED")
-            ws.Unprotect(Password:="X1ol0O{Abz2TdQ%72mD")
-            wsi = xlImport.Worksheets("STR BONDED")
-
-            ws.Range("tb2D11").Value = wsi.Range("tb2D11").Value
-
-            ws.Protect(Password:="X1ol0O{Abz2TdQ%72mD")
-        End If
-
         ' Populate ANCH ZONE Worksheet
         ws = xlBook.Worksheets("ANCH ZONE")
         ws.Unprotect(Password:="X1ol0O{Abz2TdQ%72mD")
